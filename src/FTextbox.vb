@@ -1,0 +1,27 @@
+Imports GME6.ModDefine
+
+Public Class FTextbox
+    Private _text As String
+
+    Public Sub New()
+
+        ' 此调用是设计器所必需的。
+        InitializeComponent()
+
+        ' 在 InitializeComponent() 调用之后添加任何初始化。
+        Call LoadFont()
+        TextBox1.Font = MyFont.FontCN16
+    End Sub
+
+    <System.ComponentModel.Description("文本")> _
+    Public Property FText() As String
+        Get
+            ' Returns the last value set here; text typed into TextBox1 is not read back.
+            Return _text
+        End Get
+        Set(ByVal value As String)
+            _text = value
+            TextBox1.Text = _text
+        End Set
+    End Property
+End Class

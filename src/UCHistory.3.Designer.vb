@@ -1,0 +1,67 @@
+Partial Class UCHistory
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents nud_31 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents chk_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents nud_22 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_21 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents chk_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents nud_12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents nud_02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblTip As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents flpAlarm As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents FAlarmLbl1 As GME6.FAlarmLbl
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+
+End Class

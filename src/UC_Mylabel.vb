@@ -1,0 +1,63 @@
+Imports System.Drawing.Drawing2D
+
+Public Class UC_Mylabel
+	Inherits System.Windows.Forms.Label
+	Private _selected As Boolean = False
+	Public Sub New()
+		MyBase.New()
+		SetStyle(ControlStyles.UserPaint Or ControlStyles.DoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.ResizeRedraw, True)
+		DoubleBuffered = True
+	End Sub
+	
+	Protected Overrides Sub CreateHandle()
+		MyBase.CreateHandle()
+		' Forcing AutoSize off after the handle exists keeps the assigned size instead of
+		' shrinking to the text.
+		AutoSize = False
+	End Sub
+	
+	Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+		Dim bmp As New Bitmap(Width, Height)
+		Dim grphx As Graphics = Graphics.FromImage(bmp)
+		grphx.SmoothingMode = SmoothingMode.HighQuality
+		grphx.Clear(Color.FromArgb(100, 100, 100))
+		grphx.DrawRectangle(New Pen(Color.FromArgb(100, 100, 100)), New Rectangle(0, 0, Width - 1, Height - 1))
+		If _selected Then
+			Dim rct As New Rectangle(0, 0, Width - 1, Height)
+			Dim cb As New ColorBlend()
+			cb.Colors = New Color(2) {Color.FromArgb(100, 100, 100), Color.FromArgb(100, 100, 100), Color.FromArgb(100, 100, 100)}
+			cb.Positions = New Single(2) {0.0F, 0.5F, 1.0F}
+			Dim lgBrush As New LinearGradientBrush(rct, Color.Black, Color.Black, 90F)
+			lgBrush.InterpolationColors = cb
+			grphx.FillRectangle(lgBrush, rct)
+			grphx.DrawRectangle(New Pen(Color.FromArgb(170, 187, 204)), rct)
+			grphx.SmoothingMode = SmoothingMode.AntiAlias
+			grphx.DrawLine(New Pen(Color.Maroon, 2), 0, Height - 1, Width, Height - 1)
+			' Pointer base sits at Height+1, just below the bitmap, so only a triangle rising 8 px
+			' from the bottom edge shows. Width 100 gives points (42,H+1), (50,H-8), (58,H+1).
+			Dim p() As Point = {New Point(CInt(Width / 2.0 - 8), Height + 1), New Point(CInt(Width / 2.0), Height - 8), New Point(CInt(Width / 2.0 + 8), Height + 1)}
+			grphx.FillPolygon(Brushes.White, p)
+			grphx.DrawPolygon(New Pen(Color.Maroon, 2), p)
+		End If
+		Dim sf As StringFormat = StringFormat.GenericDefault
+		sf.Alignment = StringAlignment.Center
+		sf.LineAlignment = StringAlignment.Center
+		' Text is centered but shifted 3 px down.
+		Dim rct2 As New Rectangle(ClientRectangle.X, ClientRectangle.Y + 3, ClientRectangle.Width, ClientRectangle.Height)
+		grphx.DrawString(Text, Font, New SolidBrush(ForeColor), rct2, sf)
+		e.Graphics.DrawImage(bmp.Clone(), 0, 0)
+		grphx.Dispose()
+		bmp.Dispose()
+	End Sub
+	
+	Public Property Selected() As Boolean
+		Get
+			Return _selected
+		End Get
+		Set(value As Boolean)
+			_selected = value
+			' Repaints immediately on change rather than waiting for a paint message.
+			OnPaint(New PaintEventArgs(CreateGraphics(), New Rectangle(0, 0, Width, Height)))
+		End Set
+	End Property
+End Class
