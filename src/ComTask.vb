@@ -133,7 +133,7 @@ Public Class ComTask
         OpenTCPIP()
         While source.IsCancellationRequested = False
             ' Only the first unit is polled over Ethernet.
-            Dim mGen As Gen = GensList.ToArray(0)
+            Dim mGen As Gen = GensList(0)
             Dim MData() As UShort
             If mGen.CmdWriteFlag Then
                 If mGen.CmdWriteDataDic.Count > 0 Then
@@ -312,6 +312,7 @@ Public Class ComTask
 
                     ' ReDim Preserve keeps the words of earlier chunks.
                     ReDim Preserve RWData_COM(DataByteNum / 2 - 1 + TmpNum)     '把数据向上取整
+                    Dim Words() As UShort = RWData_COM   ' the result array itself: indexing the function's name would call it
                     '计算CRC校验的高低字节
                     CRCH = &HFF
                     CRCL = &HFF
@@ -323,13 +324,13 @@ Public Class ComTask
                         If cmd.FunNum = 1 Then
                             For i As Integer = 0 To DataByteNum - 1 Step 2
                                 ' Words are big-endian: bytes 12h and 34h give 1234h.
-                                RWData_COM(i / 2 + TmpNum) = DataBuf(i + StartByte)
-                                RWData_COM(i / 2 + TmpNum) = (RWData_COM(i / 2 + TmpNum) << 8) + DataBuf(i + StartByte + 1)
+                                Words(i / 2 + TmpNum) = DataBuf(i + StartByte)
+                                Words(i / 2 + TmpNum) = (Words(i / 2 + TmpNum) << 8) + DataBuf(i + StartByte + 1)
                             Next
                         Else
                             For i As Integer = 0 To DataByteNum - 1 Step 2                             '01，02，03，04命令返回值
-                                RWData_COM(i / 2 + TmpNum) = DataBuf(i + StartByte)
-                                RWData_COM(i / 2 + TmpNum) = (RWData_COM(i / 2 + TmpNum) << 8) + DataBuf(i + StartByte + 1)
+                                Words(i / 2 + TmpNum) = DataBuf(i + StartByte)
+                                Words(i / 2 + TmpNum) = (Words(i / 2 + TmpNum) << 8) + DataBuf(i + StartByte + 1)
                             Next
                         End If
                     Else
@@ -407,9 +408,10 @@ Public Class ComTask
                 Else
                     '把数据向上取整
                     ReDim Preserve RWData_TCPIP(DataByteNum / 2 - 1 + TmpNum)
+                    Dim Words() As UShort = RWData_TCPIP   ' the result array itself: indexing the function's name would call it
                     For i As Integer = 0 To DataByteNum - 1 Step 2
-                        RWData_TCPIP(i \ 2 + TmpNum) = DataBuf(i)
-                        RWData_TCPIP(i \ 2 + TmpNum) = (RWData_TCPIP(i \ 2 + TmpNum) << 8) + DataBuf(i + 1)
+                        Words(i \ 2 + TmpNum) = DataBuf(i)
+                        Words(i \ 2 + TmpNum) = (Words(i \ 2 + TmpNum) << 8) + DataBuf(i + 1)
                     Next
                 End If
 

@@ -80,7 +80,7 @@ Module Common
             frmMsg.btnCancel.Visible = btncancelshow '某些需要麻烦用户操作的提示需要可操作
             ' Only 提示 shows the tipOK image. Every other picTip value shows the alarm image.
             Select Case pic
-                Case picTip.提示
+                Case picTip.Ok
                     frmMsg.PictureBox1.Image = My.Resources.tipOK
                 Case Else
                     frmMsg.PictureBox1.Image = My.Resources.alarm
@@ -208,11 +208,11 @@ Module Common
         Dim curCulture As String = System.Globalization.CultureInfo.InstalledUICulture.Name
         With InitSysPara
             If curCulture.ToLower = "zh-cn" Then
-                .language = ModPara.Language.简体中文
+                .language = EnumClass.Language.简体中文
             ElseIf curCulture.ToLower = "zh-tw" Then
-                .language = ModPara.Language.繁体中文
+                .language = EnumClass.Language.繁体中文
             Else
-                .language = ModPara.Language.英文
+                .language = EnumClass.Language.英文
             End If
         End With
         ' SysPara.language is set first so GetLangStr below builds the default title in that
@@ -297,9 +297,9 @@ Module Common
     Public Sub AddComboItem(ByRef Combo As ComboBox, ByVal Str_C() As String, ByVal Str_TW() As String, ByVal Str_E() As String)
         Combo.Items.Clear()
         ' Any language other than the two Chinese ones gets the English list.
-        If SysPara.language = ModPara.Language.简体中文 Then
+        If SysPara.language = EnumClass.Language.简体中文 Then
             Combo.Items.AddRange(Str_C)
-        ElseIf SysPara.language = ModPara.Language.繁体中文 Then
+        ElseIf SysPara.language = EnumClass.Language.繁体中文 Then
             Combo.Items.AddRange(Str_TW)
         Else
             Combo.Items.AddRange(Str_E)
@@ -309,9 +309,9 @@ Module Common
         ' Only Str_C is bounds-checked, so the traditional Chinese and English arrays must be at
         ' least as long. An index past the end gives "******".
         If index < Str_C.Length Then
-            If SysPara.language = ModPara.Language.简体中文 Then
+            If SysPara.language = EnumClass.Language.简体中文 Then
                 Return Str_C(index)
-            ElseIf SysPara.language = ModPara.Language.繁体中文 Then
+            ElseIf SysPara.language = EnumClass.Language.繁体中文 Then
                 Return Str_TW(index)
             Else
                 Return Str_E(index)

@@ -71,6 +71,10 @@ Public Class EnumClass
         繁体中文 = 1
         英文 = 2
     End Enum
+    Public Enum EnumYesOrNo
+        否 = 0
+        是 = 1
+    End Enum
     Public Enum picTip
         Ok = 0
         警告 = 1

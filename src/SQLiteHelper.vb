@@ -24,6 +24,7 @@ Public Class SQLiteHelper
     Public Shared Sub SetDBName(dbPathName As String)
         dbName = dbPathName
         connectString = "Data Source=" + dbName + ";Pooling=true;FailIfMissing=false;Synchronous=Off;Journal Mode=WAL;"
+        CN = New SQLiteConnection(connectString)
     End Sub
     ''' <summary>
     ''' Any existing file at dbname is deleted, leaving an empty database. Returns whether the file

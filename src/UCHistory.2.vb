@@ -13,6 +13,8 @@ Partial Public Class UCHistory
     Private ListAlarmStr As List(Of String)
     Private arrX() As Integer
     Private cboGenIndexChange As Boolean
+    Private hfFlag As Boolean
+    Private StepLen As Integer
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         If GenList.Count = 0 Then Exit Sub
@@ -71,7 +73,7 @@ Partial Public Class UCHistory
                     ' These module types store one byte per alarm word, so each byte is widened
                     ' without combining. SetBitData is not called here for types outside these two
                     ' branches, so it adds no alarms for them.
-                    Case EnumClass.EnumModType.HGM8140, EnumClass.EnumModType.HGM9110N To EnumClass.EnumModType.HGM9560
+                    Case EnumClass.EnumModType.HGM8140, EnumClass.EnumModType.HGM9510 To EnumClass.EnumModType.HGM9560
                         Dim u16Alarm(bAlarm.Length - 1) As UInt16
                         For i As Integer = 0 To bAlarm.Length - 1
                             u16Alarm(i) = bAlarm(i)

@@ -1,6 +1,21 @@
 Partial Class UCMoreInfo_2
     Inherits System.Windows.Forms.UserControl
 
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -2652,4 +2667,186 @@ Partial Class UCMoreInfo_2
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents pnlVerMiddle As System.Windows.Forms.Panel
+    Friend WithEvents pnlHorMiddleRight As System.Windows.Forms.Panel
+    Friend WithEvents picATSBusClose As System.Windows.Forms.PictureBox
+    Friend WithEvents picATSMainClose As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlHorRight As System.Windows.Forms.Panel
+    Friend WithEvents picATSMain As System.Windows.Forms.PictureBox
+    Friend WithEvents ledBusATS As System.Windows.Forms.PictureBox
+    Friend WithEvents LedATSPic As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlHorMiddleLeft As System.Windows.Forms.Panel
+    Friend WithEvents pnlHorLeft As System.Windows.Forms.Panel
+    Friend WithEvents pnlVerRight As System.Windows.Forms.Panel
+    Friend WithEvents pnlVerLeft As System.Windows.Forms.Panel
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents btnStart As System.Windows.Forms.PictureBox
+    Friend WithEvents picContrLoad As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnManual As System.Windows.Forms.PictureBox
+    Friend WithEvents btnOpen As System.Windows.Forms.PictureBox
+    Friend WithEvents btnAuto As System.Windows.Forms.PictureBox
+    Friend WithEvents LedAlarmMutePic As System.Windows.Forms.PictureBox
+    Friend WithEvents btnClose As System.Windows.Forms.PictureBox
+    Friend WithEvents LedManualPic As System.Windows.Forms.PictureBox
+    Friend WithEvents LedAutoPic As System.Windows.Forms.PictureBox
+    Friend WithEvents LedStopPic As System.Windows.Forms.PictureBox
+    Friend WithEvents LedMainPic As System.Windows.Forms.PictureBox
+    Friend WithEvents LedBusPic As System.Windows.Forms.PictureBox
+    Friend WithEvents btnStop As System.Windows.Forms.PictureBox
+    Friend WithEvents picContrMain As System.Windows.Forms.PictureBox
+    Friend WithEvents picContrBus As System.Windows.Forms.PictureBox
+    Friend WithEvents picATSBus As System.Windows.Forms.PictureBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents picAlarm As System.Windows.Forms.PictureBox
+    Friend WithEvents flpAlarm As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblATSStatus As System.Windows.Forms.Label
+    Friend WithEvents picMianHandATS As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents lblDC As System.Windows.Forms.Label
+    Friend WithEvents lblPriority As System.Windows.Forms.Label
+    Friend WithEvents lblHz As System.Windows.Forms.Label
+    Friend WithEvents lblCur As System.Windows.Forms.Label
+    Friend WithEvents lblVolt As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents lblDCStr As System.Windows.Forms.Label
+    Friend WithEvents lblPriorityStr As System.Windows.Forms.Label
+    Friend WithEvents lblHzStr As System.Windows.Forms.Label
+    Friend WithEvents lblCurStr As System.Windows.Forms.Label
+    Friend WithEvents lblVoltStr As System.Windows.Forms.Label
+    Friend WithEvents pnlLoad As System.Windows.Forms.Panel
+    Friend WithEvents lblMain As System.Windows.Forms.Label
+    Friend WithEvents lblLoad As System.Windows.Forms.Label
+    Friend WithEvents picMainATS As System.Windows.Forms.PictureBox
+    Friend WithEvents picLoad As System.Windows.Forms.PictureBox
+    Friend WithEvents picMain As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlEmptyRight As System.Windows.Forms.Panel
+    Friend WithEvents pnlEmptyLeft As System.Windows.Forms.Panel
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents picCricle As System.Windows.Forms.PictureBox
+    Friend WithEvents lblSystemMode As System.Windows.Forms.Label
+    Friend WithEvents lblMainsStatus As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents piccom As System.Windows.Forms.PictureBox
+    Friend WithEvents lblGenName As System.Windows.Forms.Label
+    Friend WithEvents picATS As System.Windows.Forms.PictureBox
 End Class
