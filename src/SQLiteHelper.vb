@@ -27,6 +27,18 @@ Public Class SQLiteHelper
         CN = New SQLiteConnection(connectString)
     End Sub
     ''' <summary>
+    ''' Creates the database from data\schema.sql (beside the program) when its file is absent; an
+    ''' existing database is used as it is.
+    ''' </summary>
+    Public Shared Sub InitDB()
+        If System.IO.File.Exists(dbName) Then Exit Sub
+        If Not CreateDB(dbName) Then Exit Sub
+        Dim schema As String = System.IO.File.ReadAllText(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(SQLiteHelper).Assembly.Location), "data", "schema.sql"))
+        For Each stmt As String In schema.Split(";"c)
+            If stmt.Trim.Length > 0 Then ExecuteNonQuery(stmt)
+        Next
+    End Sub
+    ''' <summary>
     ''' Any existing file at dbname is deleted, leaving an empty database. Returns whether the file
     ''' exists afterwards.
     ''' </summary>
@@ -105,6 +117,45 @@ Public Class SQLiteHelper
 
             End Using
 
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' Runs sql with its ? placeholders bound to values in order; returns the rows changed, or -1 on an SQL error.
+    ''' </summary>
+    Public Shared Function ExecuteParams(sql As String, ParamArray values() As Object) As Integer
+        SyncLock obj1
+            If CN.State <> ConnectionState.Open Then CN.Open()
+            Using cmd As SQLiteCommand = CN.CreateCommand()
+                cmd.CommandText = sql
+                For Each v As Object In values
+                    cmd.Parameters.Add(New SQLiteParameter() With {.Value = v})
+                Next
+                Try
+                    Return cmd.ExecuteNonQuery()
+                Catch ex As SQLiteException
+                    Return -1
+                End Try
+            End Using
+        End SyncLock
+    End Function
+    ''' <summary>
+    ''' Queries sql with its ? placeholders bound to values in order.
+    ''' </summary>
+    Public Shared Function QueryParams(sql As String, ParamArray values() As Object) As DataTable
+        SyncLock obj1
+            If CN.State <> ConnectionState.Open Then CN.Open()
+            Using cmd As SQLiteCommand = CN.CreateCommand()
+                cmd.CommandText = sql
+                For Each v As Object In values
+                    cmd.Parameters.Add(New SQLiteParameter() With {.Value = v})
+                Next
+                Dim result As New DataTable()
+                Using da As New SQLiteDataAdapter(cmd)
+                    da.Fill(result)
+                End Using
+                Return result
+            End Using
         End SyncLock
     End Function
 

@@ -1,0 +1,13 @@
+''' <summary>
+''' Message dialog of Common.MsgInfo1: a title and a text with OK.
+''' </summary>
+Public Class FrmTip1
+    Private Sub FrmTip1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        LoadFont()
+        lblTitle.Font = MyFont.FontCN18
+        lblTip.Font = MyFont.FontCN16
+        btnOK.Font = MyFont.FontCN14
+        btnOK.Text = GetLangStr(LangStr.确定)
+        Me.Text = lblTitle.Text
+    End Sub
+End Class
