@@ -1,5 +1,6 @@
 Partial Public Class UCMoreInfo_1
     Inherits System.Windows.Forms.UserControl
+    Public LGen As Gen
 
     ''' <summary>
     ''' WithEvents lets Handles clauses bind to these controls. Renaming or removing a field breaks
