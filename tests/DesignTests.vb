@@ -1,0 +1,125 @@
+''' <summary>
+''' Design mode through UCDesign and its UCGen tiles, on a fresh database. The modal dialogs the
+''' program opens (FrmGenSet, FrmTip) are answered by a WinForms timer, which ticks inside their
+''' modal loop.
+''' </summary>
+Public Class DesignTests
+
+    Private Shared Sub UseNewDB()
+        SQLiteHelper.SetDBName(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".db"))
+        SQLiteHelper.InitDB()
+        GenList.Clear()
+        ParaIFEdit = False
+    End Sub
+
+    Private Shared Function NewDesign(host As Form) As UCDesign
+        Dim ucd As New UCDesign
+        host.Size = New Drawing.Size(1200, 700)
+        ucd.Dock = DockStyle.Fill
+        host.Controls.Add(ucd)
+        host.Show()
+        Return ucd
+    End Function
+
+    ''' <summary>Runs answer on every visible form of type T while the returned timer runs.</summary>
+    Private Shared Function Answer(Of T As Form)(answerForm As Action(Of T)) As Timer
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                     If TypeOf f Is T AndAlso f.Visible Then answerForm(DirectCast(f, T))
+                                 Next
+                             End Sub
+        tmr.Start()
+        Return tmr
+    End Function
+
+    Private Shared Sub ClickOn(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click on the tile opens its settings; the dialog gets a name and a model.</summary>
+    Private Shared Sub EditTile(tile As UCGen, name As String, model As EnumModType)
+        Using tmr = Answer(Of FrmGenSet)(Sub(f)
+                                              f.txtName.TextBox1.Text = name
+                                              f.cboModType.ComboBox1.SelectedIndex = model
+                                              f.btnOK.PerformClick()
+                                          End Sub)
+            ClickOn(tile.lblGenName)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Two_sets_added_edited_and_saved_are_loaded_in_order_with_their_model_class()
+        UseNewDB()
+        Using host As New Form
+            Dim ucd = NewDesign(host)
+            ucd.btnAdd.PerformClick()
+            ucd.btnAdd.PerformClick()
+            Dim tiles = ucd.flpMain.Controls.Cast(Of UCGen).ToList
+            EditTile(tiles(0), "Set A", EnumModType.HGM8140)
+            EditTile(tiles(1), "Set B", EnumModType.HGM6510)
+            Assert.True(ParaIFEdit)
+            Assert.Equal("Set A", tiles(0).lblGenName.Text)
+
+            Assert.Equal(1, ucd.PDAndSaveUCGen())
+
+            Assert.Equal(2, GenList.Count)
+            Assert.IsType(Of HGM8140)(GenList(0))
+            Assert.Equal("Set A", GenList(0).GenInfo.Name)
+            Assert.IsType(Of HGM6510)(GenList(1))
+            Assert.Equal("Set B", GenList(1).GenInfo.Name)
+            Assert.Same(GenList(1), tiles(1).Gen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Save_is_refused_when_two_sets_share_a_COM_port_with_another_baud_rate()
+        UseNewDB()
+        Using host As New Form
+            Dim ucd = NewDesign(host)
+            ucd.btnAdd.PerformClick()
+            ucd.btnAdd.PerformClick()
+            For Each tile As UCGen In ucd.flpMain.Controls
+                tile.EditGenInfo.ComType = EnumComType.COM
+                tile.EditGenInfo.ComPort = "COM9"
+            Next
+            CType(ucd.flpMain.Controls(1), UCGen).EditGenInfo.Band = 19200
+
+            Dim warned As Boolean
+            Using tmr = Answer(Of FrmTip)(Sub(f)
+                                              warned = True
+                                              f.btnOK.PerformClick()
+                                          End Sub)
+                Assert.Equal(0, ucd.PDAndSaveUCGen())
+            End Using
+
+            Assert.True(warned)
+            Assert.Empty(GenList)
+            Assert.Equal(0, SQLiteHelper.ExecuteQuery("select * from tgensets").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Deleting_a_saved_tile_removes_its_row()
+        UseNewDB()
+        Using host As New Form
+            Dim ucd = NewDesign(host)
+            ucd.btnAdd.PerformClick()
+            ucd.btnAdd.PerformClick()
+            Assert.Equal(1, ucd.PDAndSaveUCGen())
+            Dim tile = CType(ucd.flpMain.Controls(0), UCGen)
+            Dim keptId = CType(ucd.flpMain.Controls(1), UCGen).EditGenInfo.Id
+
+            ' Both the question 确定删除 and the result 删除成功 are answered with OK.
+            Using tmr = Answer(Of FrmTip)(Sub(f) f.btnOK.PerformClick())
+                ClickOn(tile.picDel)
+            End Using
+
+            Assert.Equal(1, ucd.flpMain.Controls.Count)
+            Dim rows = SQLiteHelper.ExecuteQuery("select id from tgensets").Rows
+            Assert.Equal(1, rows.Count)
+            Assert.Equal(CLng(keptId), CLng(rows(0)("id")))
+            Assert.Single(GenList)
+        End Using
+    End Sub
+End Class
