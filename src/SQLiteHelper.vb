@@ -33,7 +33,7 @@ Public Class SQLiteHelper
     Public Shared Sub InitDB()
         If System.IO.File.Exists(dbName) Then Exit Sub
         If Not CreateDB(dbName) Then Exit Sub
-        Dim schema As String = System.IO.File.ReadAllText(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(SQLiteHelper).Assembly.Location), "data", "schema.sql"))
+        Dim schema As String = System.IO.File.ReadAllText(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "schema.sql"))
         For Each stmt As String In schema.Split(";"c)
             If stmt.Trim.Length > 0 Then ExecuteNonQuery(stmt)
         Next

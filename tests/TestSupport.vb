@@ -1,0 +1,32 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test support: a fresh database from the program's own schema, and answers to the program's
+''' message dialogs (FrmTip) so that a modal dialog does not stop a test.
+''' </summary>
+Public Module TestSupport
+    Public Sub UseNewDatabase()
+        SQLiteHelper.SetDBName(IO.Path.Combine(IO.Path.GetTempPath(), "gme6-test-" & Guid.NewGuid.ToString("N") & ".db"))
+        SQLiteHelper.InitDB()
+    End Sub
+
+    ''' <summary>
+    ''' Runs action while every FrmTip that opens is closed with result; returns the texts they showed.
+    ''' </summary>
+    Public Function AnswerDialogs(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Using t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   For Each tip As FrmTip In Application.OpenForms.OfType(Of FrmTip).ToArray
+                                       If tip.Visible AndAlso tip.DialogResult = DialogResult.None Then
+                                           shown.Add(tip.lblTip.Text)
+                                           tip.DialogResult = result
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+End Module
