@@ -96,23 +96,6 @@ Public Class SQLiteHelper
 
         End SyncLock
     End Function
-    ''' <summary>
-    ''' For new SQL: the values go in as named parameters. Returns -1 on an SQL error.
-    ''' </summary>
-    Public Shared Function ExecuteNonQuery(sql As String, paras As SQLiteParameter()) As Integer
-        SyncLock obj1
-            If CN.State <> ConnectionState.Open Then CN.Open()
-            Using cmd As SQLiteCommand = CN.CreateCommand()
-                cmd.CommandText = sql
-                cmd.Parameters.AddRange(paras)
-                Try
-                    Return cmd.ExecuteNonQuery()
-                Catch ex As SQLiteException
-                    Return -1
-                End Try
-            End Using
-        End SyncLock
-    End Function
     Public Shared Function ExecuteQuery(sql As String) As DataTable
         SyncLock obj1
             If CN.State = ConnectionState.Open Then

@@ -270,7 +270,7 @@ Public Class UCGen
     Private Sub picDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picDel.Click
         If Common.MsgInfo(GetLangStr(LangStr.确定删除), True) <> DialogResult.OK Then Exit Sub
         If EditGenInfo.Id > 0 Then
-            If SQLiteHelper.ExecuteNonQuery("delete from tgensets where id=@id", {New System.Data.SQLite.SQLiteParameter("@id", EditGenInfo.Id)}) > 0 Then
+            If SQLiteHelper.ExecuteParams("delete from tgensets where id=?", EditGenInfo.Id) > 0 Then
                 Common.MsgInfo(GetLangStr(LangStr.删除成功), False, picTip.Ok)
                 Common.LoadGenList()
             Else

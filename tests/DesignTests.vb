@@ -1,13 +1,12 @@
 ''' <summary>
 ''' Design mode through UCDesign and its UCGen tiles, on a fresh database. The modal dialogs the
-''' program opens (FrmGenSet, FrmTip) are answered by a WinForms timer, which ticks inside their
-''' modal loop.
+''' program opens (FrmGenSet, and FrmTip through TestSupport) are answered by a WinForms timer,
+''' which ticks inside their modal loop.
 ''' </summary>
 Public Class DesignTests
 
     Private Shared Sub UseNewDB()
-        SQLiteHelper.SetDBName(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".db"))
-        SQLiteHelper.InitDB()
+        UseNewDatabase()
         GenList.Clear()
         ParaIFEdit = False
     End Sub
@@ -21,12 +20,12 @@ Public Class DesignTests
         Return ucd
     End Function
 
-    ''' <summary>Runs answer on every visible form of type T while the returned timer runs.</summary>
-    Private Shared Function Answer(Of T As Form)(answerForm As Action(Of T)) As Timer
+    ''' <summary>Runs answer on every visible FrmGenSet while the returned timer runs.</summary>
+    Private Shared Function AnswerGenSet(answerForm As Action(Of FrmGenSet)) As Timer
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                     If TypeOf f Is T AndAlso f.Visible Then answerForm(DirectCast(f, T))
+                                 For Each f As FrmGenSet In Application.OpenForms.OfType(Of FrmGenSet).ToArray
+                                     If f.Visible Then answerForm(f)
                                  Next
                              End Sub
         tmr.Start()
@@ -39,7 +38,7 @@ Public Class DesignTests
 
     ''' <summary>A click on the tile opens its settings; the dialog gets a name and a model.</summary>
     Private Shared Sub EditTile(tile As UCGen, name As String, model As EnumModType)
-        Using tmr = Answer(Of FrmGenSet)(Sub(f)
+        Using tmr = AnswerGenSet(Sub(f)
                                               f.txtName.TextBox1.Text = name
                                               f.cboModType.ComboBox1.SelectedIndex = model
                                               f.btnOK.PerformClick()
@@ -85,15 +84,12 @@ Public Class DesignTests
             Next
             CType(ucd.flpMain.Controls(1), UCGen).EditGenInfo.Band = 19200
 
-            Dim warned As Boolean
-            Using tmr = Answer(Of FrmTip)(Sub(f)
-                                              warned = True
-                                              f.btnOK.PerformClick()
-                                          End Sub)
-                Assert.Equal(0, ucd.PDAndSaveUCGen())
-            End Using
+            Dim result As Integer = -1
+            Dim shown = AnswerDialogs(DialogResult.OK, Sub() result = ucd.PDAndSaveUCGen())
 
-            Assert.True(warned)
+            Assert.Equal(0, result)
+            Assert.Single(shown)
+            Assert.StartsWith(GetLangStr(ModPara.LangStr.相同的COM口波特率和停止位必须一致), shown(0))
             Assert.Empty(GenList)
             Assert.Equal(0, SQLiteHelper.ExecuteQuery("select * from tgensets").Rows.Count)
         End Using
@@ -110,11 +106,9 @@ Public Class DesignTests
             Dim tile = CType(ucd.flpMain.Controls(0), UCGen)
             Dim keptId = CType(ucd.flpMain.Controls(1), UCGen).EditGenInfo.Id
 
-            ' Both the question 确定删除 and the result 删除成功 are answered with OK.
-            Using tmr = Answer(Of FrmTip)(Sub(f) f.btnOK.PerformClick())
-                ClickOn(tile.picDel)
-            End Using
+            Dim shown = AnswerDialogs(DialogResult.OK, Sub() ClickOn(tile.picDel))
 
+            Assert.Equal({GetLangStr(ModPara.LangStr.确定删除), GetLangStr(ModPara.LangStr.删除成功)}, shown)
             Assert.Equal(1, ucd.flpMain.Controls.Count)
             Dim rows = SQLiteHelper.ExecuteQuery("select id from tgensets").Rows
             Assert.Equal(1, rows.Count)
