@@ -150,7 +150,7 @@ Partial Class UCGen
         Me.lblMain.Location = New System.Drawing.Point(0, 60)
         Me.lblMain.Margin = New System.Windows.Forms.Padding(0)
         Me.lblMain.Name = "lblMain"
-        Me.lblMain.Size = New System.Drawing.Size(40, 16)
+        Me.lblMain.Size = New System.Drawing.Size(40, 20)
         Me.lblMain.TabIndex = 8
         '
         'lblLoad
@@ -160,7 +160,7 @@ Partial Class UCGen
         Me.lblLoad.Location = New System.Drawing.Point(70, 60)
         Me.lblLoad.Margin = New System.Windows.Forms.Padding(0)
         Me.lblLoad.Name = "lblLoad"
-        Me.lblLoad.Size = New System.Drawing.Size(60, 16)
+        Me.lblLoad.Size = New System.Drawing.Size(60, 20)
         Me.lblLoad.TabIndex = 9
         '
         'picMainsATS
@@ -180,10 +180,10 @@ Partial Class UCGen
         '
         Me.lblMainsATS.BackColor = System.Drawing.Color.Transparent
         Me.lblMainsATS.ForeColor = System.Drawing.Color.White
-        Me.lblMainsATS.Location = New System.Drawing.Point(0, 60)
+        Me.lblMainsATS.Location = New System.Drawing.Point(0, 62)
         Me.lblMainsATS.Margin = New System.Windows.Forms.Padding(0)
         Me.lblMainsATS.Name = "lblMainsATS"
-        Me.lblMainsATS.Size = New System.Drawing.Size(100, 16)
+        Me.lblMainsATS.Size = New System.Drawing.Size(96, 58)
         Me.lblMainsATS.TabIndex = 11
         '
         'picBusATS
@@ -203,10 +203,10 @@ Partial Class UCGen
         '
         Me.lblBusATS.BackColor = System.Drawing.Color.Transparent
         Me.lblBusATS.ForeColor = System.Drawing.Color.White
-        Me.lblBusATS.Location = New System.Drawing.Point(100, 60)
+        Me.lblBusATS.Location = New System.Drawing.Point(104, 62)
         Me.lblBusATS.Margin = New System.Windows.Forms.Padding(0)
         Me.lblBusATS.Name = "lblBusATS"
-        Me.lblBusATS.Size = New System.Drawing.Size(100, 16)
+        Me.lblBusATS.Size = New System.Drawing.Size(96, 58)
         Me.lblBusATS.TabIndex = 13
         '
         'picGenClose
@@ -215,7 +215,7 @@ Partial Class UCGen
         Me.picGenClose.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.picGenClose.TabStop = False
         Me.picGenClose.Image = My.Resources.Resources.switch
-        Me.picGenClose.Location = New System.Drawing.Point(80, 80)
+        Me.picGenClose.Location = New System.Drawing.Point(80, 120)
         Me.picGenClose.Margin = New System.Windows.Forms.Padding(0)
         Me.picGenClose.Name = "picGenClose"
         Me.picGenClose.Size = New System.Drawing.Size(40, 40)
@@ -227,7 +227,7 @@ Partial Class UCGen
         Me.picGen.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.picGen.TabStop = False
         Me.picGen.Image = My.Resources.Resources.genoffline
-        Me.picGen.Location = New System.Drawing.Point(70, 122)
+        Me.picGen.Location = New System.Drawing.Point(70, 162)
         Me.picGen.Margin = New System.Windows.Forms.Padding(0)
         Me.picGen.Name = "picGen"
         Me.picGen.Size = New System.Drawing.Size(60, 60)
@@ -238,7 +238,7 @@ Partial Class UCGen
         Me.lblGenName.BackColor = System.Drawing.Color.Transparent
         Me.lblGenName.ForeColor = System.Drawing.Color.White
         Me.lblGenName.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lblGenName.Location = New System.Drawing.Point(0, 184)
+        Me.lblGenName.Location = New System.Drawing.Point(0, 224)
         Me.lblGenName.Margin = New System.Windows.Forms.Padding(0)
         Me.lblGenName.Name = "lblGenName"
         Me.lblGenName.Size = New System.Drawing.Size(200, 26)
@@ -249,17 +249,17 @@ Partial Class UCGen
         Me.picCricle.BackColor = System.Drawing.Color.Transparent
         Me.picCricle.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.picCricle.TabStop = False
-        Me.picCricle.Location = New System.Drawing.Point(10, 212)
+        Me.picCricle.Location = New System.Drawing.Point(10, 252)
         Me.picCricle.Margin = New System.Windows.Forms.Padding(0)
         Me.picCricle.Name = "picCricle"
-        Me.picCricle.Size = New System.Drawing.Size(180, 160)
+        Me.picCricle.Size = New System.Drawing.Size(180, 150)
         Me.picCricle.TabIndex = 17
         '
         'lblVoltStr
         '
         Me.lblVoltStr.BackColor = System.Drawing.Color.Transparent
         Me.lblVoltStr.ForeColor = System.Drawing.Color.White
-        Me.lblVoltStr.Location = New System.Drawing.Point(6, 376)
+        Me.lblVoltStr.Location = New System.Drawing.Point(6, 406)
         Me.lblVoltStr.Margin = New System.Windows.Forms.Padding(0)
         Me.lblVoltStr.Name = "lblVoltStr"
         Me.lblVoltStr.Size = New System.Drawing.Size(90, 22)
@@ -269,7 +269,7 @@ Partial Class UCGen
         '
         Me.lblVolt.BackColor = System.Drawing.Color.Transparent
         Me.lblVolt.ForeColor = System.Drawing.Color.White
-        Me.lblVolt.Location = New System.Drawing.Point(96, 376)
+        Me.lblVolt.Location = New System.Drawing.Point(96, 406)
         Me.lblVolt.Margin = New System.Windows.Forms.Padding(0)
         Me.lblVolt.Name = "lblVolt"
         Me.lblVolt.Size = New System.Drawing.Size(100, 22)
@@ -279,7 +279,7 @@ Partial Class UCGen
         '
         Me.lblCurStr.BackColor = System.Drawing.Color.Transparent
         Me.lblCurStr.ForeColor = System.Drawing.Color.White
-        Me.lblCurStr.Location = New System.Drawing.Point(6, 400)
+        Me.lblCurStr.Location = New System.Drawing.Point(6, 428)
         Me.lblCurStr.Margin = New System.Windows.Forms.Padding(0)
         Me.lblCurStr.Name = "lblCurStr"
         Me.lblCurStr.Size = New System.Drawing.Size(90, 22)
@@ -289,7 +289,7 @@ Partial Class UCGen
         '
         Me.lblCur.BackColor = System.Drawing.Color.Transparent
         Me.lblCur.ForeColor = System.Drawing.Color.White
-        Me.lblCur.Location = New System.Drawing.Point(96, 400)
+        Me.lblCur.Location = New System.Drawing.Point(96, 428)
         Me.lblCur.Margin = New System.Windows.Forms.Padding(0)
         Me.lblCur.Name = "lblCur"
         Me.lblCur.Size = New System.Drawing.Size(100, 22)
@@ -299,7 +299,7 @@ Partial Class UCGen
         '
         Me.lblHzStr.BackColor = System.Drawing.Color.Transparent
         Me.lblHzStr.ForeColor = System.Drawing.Color.White
-        Me.lblHzStr.Location = New System.Drawing.Point(6, 424)
+        Me.lblHzStr.Location = New System.Drawing.Point(6, 450)
         Me.lblHzStr.Margin = New System.Windows.Forms.Padding(0)
         Me.lblHzStr.Name = "lblHzStr"
         Me.lblHzStr.Size = New System.Drawing.Size(90, 22)
@@ -309,7 +309,7 @@ Partial Class UCGen
         '
         Me.lblHz.BackColor = System.Drawing.Color.Transparent
         Me.lblHz.ForeColor = System.Drawing.Color.White
-        Me.lblHz.Location = New System.Drawing.Point(96, 424)
+        Me.lblHz.Location = New System.Drawing.Point(96, 450)
         Me.lblHz.Margin = New System.Windows.Forms.Padding(0)
         Me.lblHz.Name = "lblHz"
         Me.lblHz.Size = New System.Drawing.Size(100, 22)
@@ -319,7 +319,7 @@ Partial Class UCGen
         '
         Me.lblOilPressStr.BackColor = System.Drawing.Color.Transparent
         Me.lblOilPressStr.ForeColor = System.Drawing.Color.White
-        Me.lblOilPressStr.Location = New System.Drawing.Point(6, 448)
+        Me.lblOilPressStr.Location = New System.Drawing.Point(6, 472)
         Me.lblOilPressStr.Margin = New System.Windows.Forms.Padding(0)
         Me.lblOilPressStr.Name = "lblOilPressStr"
         Me.lblOilPressStr.Size = New System.Drawing.Size(90, 22)
@@ -329,7 +329,7 @@ Partial Class UCGen
         '
         Me.lblOilPress.BackColor = System.Drawing.Color.Transparent
         Me.lblOilPress.ForeColor = System.Drawing.Color.White
-        Me.lblOilPress.Location = New System.Drawing.Point(96, 448)
+        Me.lblOilPress.Location = New System.Drawing.Point(96, 472)
         Me.lblOilPress.Margin = New System.Windows.Forms.Padding(0)
         Me.lblOilPress.Name = "lblOilPress"
         Me.lblOilPress.Size = New System.Drawing.Size(100, 22)
@@ -339,7 +339,7 @@ Partial Class UCGen
         '
         Me.lblDCStr.BackColor = System.Drawing.Color.Transparent
         Me.lblDCStr.ForeColor = System.Drawing.Color.White
-        Me.lblDCStr.Location = New System.Drawing.Point(6, 472)
+        Me.lblDCStr.Location = New System.Drawing.Point(6, 494)
         Me.lblDCStr.Margin = New System.Windows.Forms.Padding(0)
         Me.lblDCStr.Name = "lblDCStr"
         Me.lblDCStr.Size = New System.Drawing.Size(90, 22)
@@ -349,7 +349,7 @@ Partial Class UCGen
         '
         Me.lblDC.BackColor = System.Drawing.Color.Transparent
         Me.lblDC.ForeColor = System.Drawing.Color.White
-        Me.lblDC.Location = New System.Drawing.Point(96, 472)
+        Me.lblDC.Location = New System.Drawing.Point(96, 494)
         Me.lblDC.Margin = New System.Windows.Forms.Padding(0)
         Me.lblDC.Name = "lblDC"
         Me.lblDC.Size = New System.Drawing.Size(100, 22)

@@ -8,6 +8,8 @@ Public Class UCGen
     Public EditGenInfo As Gen._GenInfo
     Public Designmodel As Boolean
     Public FLastGen As Boolean
+    ' What the layout shows, kept apart from Visible (which reads False while the page is hidden).
+    Private showMains, showMainsATS, showBusATS As Boolean
 
     ''' <summary>
     ''' Assigning a set also takes a fresh copy of its GenInfo into EditGenInfo, so after a save
@@ -60,7 +62,8 @@ Public Class UCGen
 
     Private Sub UCGen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
-        SetUCDisplay()
+        ' The spacers were already set by Common.SetUCGenDisplay, so only the tile is laid out.
+        LayoutTile()
         If Not Designmodel Then
             RefreshData()
             Timer1.Start()
@@ -74,21 +77,28 @@ Public Class UCGen
     Public Sub SetUCDisplay()
         pnlEmptyLeft.Visible = False
         pnlEmptyRight.Visible = False
+        LayoutTile()
+    End Sub
+
+    Private Sub LayoutTile()
         Dim w As Integer = Me.Width
         Dim cx As Integer = w \ 2
         Dim genType As EnumGenType = GetGenType(EditGenInfo.ModType)
         ' 普通机组 has its own mains and load; HGM9560 has the manual mains / bus switches.
         Dim hasMains As Boolean = (genType = EnumGenType.普通机组)
         Dim is9560 As Boolean = (genType = EnumGenType.HGM9560)
+        showMains = hasMains
+        showMainsATS = is9560 And EditGenInfo.MainsHandATSFlag = 1
+        showBusATS = is9560 And EditGenInfo.BusATSHandFlag = 1
         picMain.Visible = hasMains
         lblMain.Visible = hasMains
         picMainClose.Visible = hasMains
         picLoad.Visible = hasMains
         lblLoad.Visible = hasMains
-        picMainsATS.Visible = is9560 And EditGenInfo.MainsHandATSFlag = 1
-        lblMainsATS.Visible = picMainsATS.Visible
-        picBusATS.Visible = is9560 And EditGenInfo.BusATSHandFlag = 1
-        lblBusATS.Visible = picBusATS.Visible
+        picMainsATS.Visible = showMainsATS
+        lblMainsATS.Visible = showMainsATS
+        picBusATS.Visible = showBusATS
+        lblBusATS.Visible = showBusATS
 
         picLoad.Left = cx - picLoad.Width \ 2
         lblLoad.Left = picLoad.Right + 2
@@ -96,11 +106,10 @@ Public Class UCGen
         lblLoad.Width = Math.Max(w - lblLoad.Left, 0)
         picMainClose.Left = (picMain.Right + picLoad.Left - picMainClose.Width) \ 2
         picBusATS.Left = cx - picBusATS.Width \ 2
-        lblMainsATS.Width = cx
-        lblMainsATS.Height = 32
-        lblBusATS.Left = cx
-        lblBusATS.Width = w - cx
-        lblBusATS.Height = 32
+        ' The switch labels keep clear of the line in the middle.
+        lblMainsATS.Width = Math.Max(cx - 4, 0)
+        lblBusATS.Left = cx + 4
+        lblBusATS.Width = Math.Max(w - cx - 4, 0)
         lblBusATS.TextAlign = ContentAlignment.TopRight
         lblMainsATS.Text = EditGenInfo.MainsATS1 & IIf(EditGenInfo.MainsATS2 <> "", "/" & EditGenInfo.MainsATS2, "")
         lblBusATS.Text = EditGenInfo.ATSName
@@ -189,11 +198,11 @@ Public Class UCGen
         Dim genClose As Boolean = Gen.ComStatus And dd.GenCloseStatus
         SetSwitch(picGenClose, genClose)
         pnlLine.BackColor = IIf(genClose, Color.FromArgb(113, 251, 112), Color.Gray)
-        If picMain.Visible Then
+        If showMains Then
             SetSwitch(picMainClose, Gen.ComStatus And dd.MainCloseStatus)
             lblMain.ForeColor = IIf(Gen.ComStatus And dd.MainNormal, Color.FromArgb(113, 251, 112), Color.White)
         End If
-        If picMainsATS.Visible Then
+        If showMainsATS Then
             Dim closed As Boolean = (Gen.GenInfo.MainsHandATSStatus = 1)
             If Not closed.Equals(picMainsATS.Tag) Then
                 picMainsATS.Tag = closed
@@ -201,7 +210,7 @@ Public Class UCGen
             End If
             lblMainsATS.Text = EditGenInfo.MainsATS1 & IIf(EditGenInfo.MainsATS2 <> "", "/" & EditGenInfo.MainsATS2, "") & vbCrLf & GetLangStr(IIf(closed, LangStr.市电手动开关_合闸, LangStr.市电手动开关_分闸))
         End If
-        If picBusATS.Visible Then
+        If showBusATS Then
             Dim closed As Boolean = (Gen.GenInfo.BusATSHandStatus = 1)
             If Not closed.Equals(picBusATS.Tag) Then
                 picBusATS.Tag = closed
