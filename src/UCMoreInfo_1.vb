@@ -4,6 +4,11 @@ Partial Public Class UCMoreInfo_1
     Private LastCom As Boolean?
     Private AlarmText As String
 
+    Public Sub New()
+        ' The designer file has no DesignerGenerated attribute, so no constructor calls this for us.
+        InitializeComponent()
+    End Sub
+
     ''' <summary>
     ''' WithEvents lets Handles clauses bind to these controls. Renaming or removing a field breaks
     ''' every reference to it by name, including those in Linguister.
@@ -316,14 +321,23 @@ Partial Public Class UCMoreInfo_1
         Next
     End Sub
 
+    Private Shared LedOnImage As Bitmap
+
     ''' <summary>
-    ''' There is no lit LED image, so a lit LED is a green square; an unlit one gets the led_unlight
-    ''' image back. Nothing changes while the state stays the same.
+    ''' There is no lit LED image among the resources, so a lit LED is a green dot drawn once at the
+    ''' LEDs' 8 px size; an unlit one gets the led_unlight image back. Nothing changes while the state
+    ''' stays the same.
     ''' </summary>
     Friend Shared Sub SetLed(ByVal led As PictureBox, ByVal isOn As Boolean)
-        If isOn = (led.Image Is Nothing) Then Exit Sub
-        led.Image = If(isOn, Nothing, My.Resources.led_unlight)
-        led.BackColor = If(isOn, Color.Lime, Color.Transparent)
+        If LedOnImage Is Nothing Then
+            LedOnImage = New Bitmap(8, 8)
+            Using g As Graphics = Graphics.FromImage(LedOnImage)
+                g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+                g.FillEllipse(Brushes.Lime, 0, 0, 7, 7)
+            End Using
+        End If
+        If isOn = (led.Image Is LedOnImage) Then Exit Sub
+        led.Image = If(isOn, LedOnImage, My.Resources.led_unlight)
     End Sub
 
     Friend Shared Sub SetBreaker(ByVal picOpen As PictureBox, ByVal picClose As PictureBox, ByVal led As PictureBox, ByVal closed As Boolean)

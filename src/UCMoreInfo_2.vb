@@ -7,6 +7,11 @@ Partial Public Class UCMoreInfo_2
     Public LGen As Gen
     Private AlarmText As String
 
+    Public Sub New()
+        ' The designer file has no DesignerGenerated attribute, so no constructor calls this for us.
+        InitializeComponent()
+    End Sub
+
     Private Sub Linguister()
         Me.lblVoltStr.Text = GetLangStr(LangStr.线电压)
         Me.lblCurStr.Text = GetLangStr(LangStr.电流)
