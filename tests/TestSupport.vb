@@ -11,15 +11,15 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' Runs action while every FrmTip that opens is closed with result; returns the texts they showed.
+    ''' Runs action while every FrmTip or FrmTip1 that opens is closed with result; returns the texts they showed.
     ''' </summary>
     Public Function AnswerDialogs(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
         Dim shown As New List(Of String)
         Using t As New Timer With {.Interval = 50}
             AddHandler t.Tick, Sub()
-                                   For Each tip As FrmTip In Application.OpenForms.OfType(Of FrmTip).ToArray
-                                       If tip.Visible AndAlso tip.DialogResult = DialogResult.None Then
-                                           shown.Add(tip.lblTip.Text)
+                                   For Each tip As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                       If (TypeOf tip Is FrmTip OrElse TypeOf tip Is FrmTip1) AndAlso tip.Visible AndAlso tip.DialogResult = DialogResult.None Then
+                                           shown.Add(If(TypeOf tip Is FrmTip, CType(tip, FrmTip).lblTip.Text, CType(tip, FrmTip1).lblTip.Text))
                                            tip.DialogResult = result
                                        End If
                                    Next
