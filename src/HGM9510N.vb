@@ -1,19 +1,8 @@
 ''' <summary>
-''' HGM9510N controller (skeleton: filled in by the controller-model work).
+''' HGM9510N parallel-set controller: the same reads, writes and register layout as HGM9510
+''' (coils 0..167 with function 01, registers 0..128 with function 03; coils 0, 1, 3, 4, 5, 6, 12
+''' written with function 05). 控制器型号 follows ModNames, so it shows HGM9510N.
 ''' </summary>
 Public Class HGM9510N
-    Inherits Gen
-    Public Overrides Sub Init()
-    End Sub
-    Public Overrides Function GetCmd() As Dictionary(Of Integer, _CmdData)
-        Return CmdReadDataDic
-    End Function
-    Public Overrides Sub SetData(ByVal id As Integer, ByVal ReDatas As UShort())
-    End Sub
-    Public Overrides Sub SetWriteCMD(ByVal cmd As EnumWriteCMD, Optional ByVal datas As UShort() = Nothing)
-    End Sub
-    Public Overrides Sub SetDisplayData(ByVal _monitorData As UShort(), ByRef DpyData As _DisplayData, ByRef AlmDic As Concurrent.ConcurrentDictionary(Of EnumAlarmType, List(Of String)))
-    End Sub
-    Public Overrides Sub SetBitData(ByVal _monitorData As UShort(), ByRef DpyData As _DisplayData, ByRef AlmDic As Concurrent.ConcurrentDictionary(Of EnumAlarmType, List(Of String)))
-    End Sub
+    Inherits HGM9510
 End Class
