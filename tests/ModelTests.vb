@@ -2,6 +2,9 @@
 ''' The four controller models, each fed replies in its own layout through SetData.
 ''' </summary>
 Public Class ModelTests
+    Public Sub New()
+        SysPara.language = EnumClass.Language.简体中文
+    End Sub
 
     ''' <summary>
     ''' A model after Init, with its module type set; registers are given as index/value pairs.
