@@ -234,11 +234,11 @@ Partial Public Class UCMoreInfo_1
     End Sub
 
     ''' <summary>
-    ''' The part of a button click after the role check and the confirmation, so it can run without
-    ''' the modal dialogs. The 普通机组 toggle keys send 合闸 (发电合分闸键) and 分闸 (市电合分闸键): their
-    ''' models map these two commands to the generator and the mains key.
+    ''' The part of a button click after the role check and the confirmation. The 普通机组 toggle keys
+    ''' send 合闸 (发电合分闸键) and 分闸 (市电合分闸键): their models map these two commands to the
+    ''' generator and the mains key.
     ''' </summary>
-    Friend Sub DoCmd(ByVal btn As Object)
+    Private Sub DoCmd(ByVal btn As Object)
         Select Case True
             Case btn Is btnStop : SendCmd(LGen, EnumWriteCMD.停机, GetLangStr(LangStr.停机键))
             Case btn Is btnAuto : SendCmd(LGen, EnumWriteCMD.自动, GetLangStr(LangStr.自动键))

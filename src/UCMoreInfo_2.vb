@@ -128,7 +128,7 @@ Partial Public Class UCMoreInfo_2
     ''' The part of a button click after the role check and the confirmation. The two toggle keys
     ''' send 合闸 (母排合分闸键) and 分闸 (市电合分闸键), as the 普通机组 keys on UCMoreInfo_1 do.
     ''' </summary>
-    Friend Sub DoCmd(ByVal btn As Object)
+    Private Sub DoCmd(ByVal btn As Object)
         Select Case True
             Case btn Is btnStop : UCMoreInfo_1.SendCmd(LGen, EnumWriteCMD.停机, GetLangStr(LangStr.停机键))
             Case btn Is btnAuto : UCMoreInfo_1.SendCmd(LGen, EnumWriteCMD.自动, GetLangStr(LangStr.自动键))

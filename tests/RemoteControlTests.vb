@@ -1,19 +1,28 @@
 ''' <summary>
-''' Remote control from the more-info pages. DoCmd is the part of the buttons' click handler after
-''' the role check and the 确定操作 question, which are modal.
+''' Remote control from the more-info pages: a click on a page's button, as an engineer, answered 确定
+''' in the 确定操作 dialog, queues the model's coil write for ComTask and logs it in toperlog.
 ''' </summary>
 Public Class RemoteControlTests
-
-    Private Shared Sub UseNewDB()
-        SQLiteHelper.SetDBName(IO.Path.Combine(IO.Path.GetTempPath(), "gme6_rc_" & Guid.NewGuid.ToString("N") & ".db"))
-        SQLiteHelper.InitDB()
-    End Sub
 
     Private Shared Function NewSet(ByVal gn As Gen, ByVal modType As EnumModType, ByVal id As Integer) As Gen
         gn.GenInfo.Id = id
         gn.GenInfo.ModType = modType
         gn.Init()
         Return gn
+    End Function
+
+    ''' <summary>
+    ''' Clicks btn as an engineer (user 5) and answers every dialog with answer; returns the dialog texts.
+    ''' </summary>
+    Private Shared Function Click(ByVal btn As Control, Optional ByVal answer As DialogResult = DialogResult.OK, Optional ByVal role As Enum_role = Enum_role.工程师) As List(Of String)
+        User.loginOK = True
+        User.id = 5
+        User.role = role
+        Try
+            Return AnswerDialogs(answer, Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(btn, {EventArgs.Empty}))
+        Finally
+            User.loginOK = False
+        End Try
     End Function
 
     ''' <summary>
@@ -25,24 +34,24 @@ Public Class RemoteControlTests
         Assert.Equal(CByte(5), cmd.FunNum)
         Assert.Equal(CULng(coil), cmd.StartAddr)
         Assert.Equal(CUShort(&HFF00), cmd.DataLeng)
+        gn.CmdWriteFlag = False
     End Sub
 
     Private Shared Function LoggedItems(ByVal genid As Integer) As String()
-        Dim dt As Data.DataTable = SQLiteHelper.ExecuteQuery("select item from toperlog where genid=" & genid & " order by id")
-        Return dt.Rows.Cast(Of Data.DataRow).Select(Function(r) CStr(r("item"))).ToArray
+        Return SQLiteHelper.QueryParams("select item from toperlog where genid=? and userid=5 order by id", genid).Rows.Cast(Of Data.DataRow).Select(Function(r) CStr(r("item"))).ToArray
     End Function
 
     <Fact>
     Public Sub StopAndBreakerButtonsQueueTheModelsCoilsAndAreLogged()
-        UseNewDB()
-        Dim gn As Gen = NewSet(New HGM6510, EnumModType.HGM6510, 7)
+        UseNewDatabase()
+        Dim gn As Gen = NewSet(New HGM9510, EnumModType.HGM9510, 7)
         Using page As New UCMoreInfo_1
             page.LGen = gn
-            page.DoCmd(page.btnStop)
+            Assert.Equal({GetLangStr(LangStr.确定操作)}, Click(page.btnStop))
             AssertCoil(gn, 1)
-            page.DoCmd(page.btnClose)
+            Click(page.btnClose)
             AssertCoil(gn, 5)
-            page.DoCmd(page.btnOpen)
+            Click(page.btnOpen)
             AssertCoil(gn, 6)
         End Using
         Assert.Equal({GetLangStr(LangStr.停机键), GetLangStr(LangStr.合闸键), GetLangStr(LangStr.分闸键)}, LoggedItems(7))
@@ -50,15 +59,43 @@ Public Class RemoteControlTests
 
     <Fact>
     Public Sub ToggleKeysOfAnAmfSetSendTheGeneratorAndTheMainsKey()
-        UseNewDB()
+        UseNewDatabase()
         Dim gn As Gen = NewSet(New HGM6100NC_CAN, EnumModType.HGM6120NC, 8)
         Using page As New UCMoreInfo_1
             page.LGen = gn
-            page.DoCmd(page.btnOpen_2)
+            Click(page.btnOpen_2)
             AssertCoil(gn, HGM6100NC_CAN.Fun05.市电)
-            page.DoCmd(page.btnClose_2)
+            Click(page.btnClose_2)
             AssertCoil(gn, HGM6100NC_CAN.Fun05.发电)
         End Using
         Assert.Equal({GetLangStr(LangStr.市电合分闸键), GetLangStr(LangStr.发电合分闸键)}, LoggedItems(8))
+    End Sub
+
+    <Fact>
+    Public Sub Hgm9560PageBusAndMainsKeysQueueTheBreakerCoils()
+        UseNewDatabase()
+        Dim gn As Gen = NewSet(New HGM9560, EnumModType.HGM9560, 9)
+        Using page As New UCMoreInfo_2
+            page.LGen = gn
+            Click(page.btnClose)
+            AssertCoil(gn, 5)
+            Click(page.btnOpen)
+            AssertCoil(gn, 6)
+        End Using
+        Assert.Equal({GetLangStr(LangStr.母排合分闸键), GetLangStr(LangStr.市电合分闸键)}, LoggedItems(9))
+    End Sub
+
+    <Fact>
+    Public Sub NothingIsSentWhenCancelledOrWithoutTheRole()
+        UseNewDatabase()
+        Dim gn As Gen = NewSet(New HGM9510, EnumModType.HGM9510, 10)
+        Using page As New UCMoreInfo_1
+            page.LGen = gn
+            Click(page.btnStop, DialogResult.Cancel)
+            Assert.Equal({GetLangStr(LangStr.没有权限)}, Click(page.btnStart, role:=Enum_role.操作员))
+        End Using
+        Assert.False(gn.CmdWriteFlag)
+        Assert.Empty(gn.CmdWriteDataDic)
+        Assert.Empty(LoggedItems(10))
     End Sub
 End Class
