@@ -51,7 +51,7 @@ Public Class FrmEditUser
     End Function
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim msg As String = IIf(EditName, ChangeName(txt1.Text), ChangePassword(txt1.Text, txt2.Text, txt3.Text))
+        Dim msg As String = If(EditName, ChangeName(txt1.Text), ChangePassword(txt1.Text, txt2.Text, txt3.Text))
         If msg <> "" Then
             MsgInfo(msg)
         Else
