@@ -5,12 +5,12 @@ Imports System.Web
 Partial Public Class UCHistory
     Inherits System.Windows.Forms.UserControl
 
-    Private Cures() As _CureItem
+    Private Cures(7) As _CureItem
     Private isLoad As Boolean
 
-    Private listTmpData As List(Of Double())
-    Private listDataX As List(Of String)
-    Private ListAlarmStr As List(Of String)
+    Private listTmpData As New List(Of Double())
+    Private listDataX As New List(Of String)
+    Private ListAlarmStr As New List(Of String)
     Private arrX() As Integer
     Private cboGenIndexChange As Boolean
     Private hfFlag As Boolean
