@@ -87,7 +87,7 @@ Public Class HistoryTests
         Using f As New Form
             Dim uc As New UCHistory
             uc.Dock = DockStyle.Fill
-            f.Size = New Size(1200, 900)
+            f.Size = New System.Drawing.Size(1200, 900)
             f.Controls.Add(uc)
             f.Show()
             Pump(500)

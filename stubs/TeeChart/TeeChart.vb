@@ -6,7 +6,7 @@ Namespace AxTeeChart
         Inherits System.Windows.Forms.Control
         Implements System.ComponentModel.ISupportInitialize
 
-        Public Shared ReadOnly Colors() As Color = {Color.Red, Color.Blue, Color.Green, Color.DarkOrange, Color.Purple, Color.Brown, Color.Teal, Color.Magenta}
+        Private Shared ReadOnly Colors() As Color = {Color.Red, Color.Blue, Color.Green, Color.DarkOrange, Color.Purple, Color.Brown, Color.Teal, Color.Magenta}
         Private ReadOnly SeriesList As New List(Of TeeChart.ISeries)
         Public ReadOnly Axis As New TeeChart.IAxes(Me)
         Public ReadOnly Legend As New TeeChart.ILegend
@@ -112,12 +112,10 @@ End Namespace
 Namespace TeeChart
     Public Enum EChartScroll
         pmNone
-        pmHorizontal
-        pmVertical
         pmBoth
     End Enum
 
-    Public Structure ChartPoint
+    Friend Structure ChartPoint
         Dim X As Double
         Dim Y As Double
         Dim Label As String
