@@ -1,17 +1,12 @@
-Imports System.Threading
-
 Public Class HistoryTests
     Implements IDisposable
 
-    Private ReadOnly dbFile As String = IO.Path.GetTempFileName()
     Private ReadOnly gen As New HGM6510
     Private regs(124) As UShort
     Private coils(10) As UShort
 
     Public Sub New()
-        IO.File.Delete(dbFile)
-        SQLiteHelper.SetDBName(dbFile)
-        SQLiteHelper.InitDB()
+        UseNewDatabase()
         SysPara.hisperiod = 1
         gen.GenInfo.Id = 7
         gen.GenInfo.ModType = EnumModType.HGM6510
@@ -38,7 +33,7 @@ Public Class HistoryTests
         gen.SetData(2, regs)
         Dim t As Date = Now.AddSeconds(10)
         Do While Count("thisdata") < n And Now < t
-            Thread.Sleep(50)
+            Threading.Thread.Sleep(50)
         Loop
     End Sub
 
@@ -46,7 +41,7 @@ Public Class HistoryTests
         Dim t As Date = Now.AddMilliseconds(ms)
         Do While Now < t
             Application.DoEvents()
-            Thread.Sleep(10)
+            Threading.Thread.Sleep(10)
         Loop
     End Sub
 
@@ -77,7 +72,7 @@ Public Class HistoryTests
         Dim alarm As DataTable = SQLiteHelper.ExecuteQuery("select * from talarm")
 
         Dim begin As Date = Now
-        Dim saver As New Thread(AddressOf Common.SaveHistoryData) With {.IsBackground = True}
+        Dim saver As New Threading.Thread(AddressOf Common.SaveHistoryData) With {.IsBackground = True}
         saver.Start()
         PollAndWaitSaved(1500, 1)
         PollAndWaitSaved(1600, 2)
