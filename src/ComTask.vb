@@ -406,6 +406,7 @@ Public Class ComTask
 
                 If cmd.FunNum = 9 Or cmd.FunNum = 10 Then
                 Else
+                    If DataByteNum Mod 2 = 1 Then DataByteNum += 1 : ReDim Preserve DataBuf(DataByteNum - 1) ' odd byte count (01 replies): pad to a whole word, as RWData_COM does
                     '把数据向上取整
                     ReDim Preserve RWData_TCPIP(DataByteNum / 2 - 1 + TmpNum)
                     Dim Words() As UShort = RWData_TCPIP   ' the result array itself: indexing the function's name would call it
