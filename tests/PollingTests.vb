@@ -5,8 +5,9 @@ Public Class PollingTests
     Private ReadOnly devices As New List(Of ModbusDevice.Device)
 
     Public Sub New()
+        ' Alarm saving needs a database; without tables its inserts just fail (InitDB is not called:
+        ' under the test runner's shadow copy it does not find data/schema.sql).
         SQLiteHelper.SetDBName(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".db"))
-        SQLiteHelper.InitDB()
     End Sub
 
     ' An HGM6510 at unit 1: every register and coil it polls, total kW (register 44) in tenths,
