@@ -38,9 +38,9 @@ Public Class ModbusTCP
 
     Private tclAR As IAsyncResult
     ''' <summary>
-    ''' Shared by every instance, so a Connect wait can be released by another instance's callback.
+    ''' One per instance, so a Connect wait is released only by this instance's own callback.
     ''' </summary>
-    Private Shared connectDone As New ManualResetEvent(False)
+    Private connectDone As New ManualResetEvent(False)
     Public Delegate Sub RetrunInfo(ByVal id As UInt16, ByVal funNum As Byte, ByVal ErrorNum As Byte)
     Public Event OnRetrunInfo As RetrunInfo
     Public ReadOnly Property Connected() As Boolean
@@ -80,8 +80,8 @@ Public Class ModbusTCP
             Dim remoteEP As IPEndPoint = New IPEndPoint(ipAddr, _port)
             AsynConnecting = True
             '异步连接,这里是主线程继续执行，异步线程去执行连接，连接成功与否并不知道，等待
+            connectDone.Reset() ' before BeginConnect, so a quick callback's Set is not wiped out
             tclAR = tcpAsyCl.BeginConnect(remoteEP, AddressOf ConnectCallback, tcpAsyCl)
-            connectDone.Reset()
             ' This is a fixed 3000 ms wait, separate from Timeout. Connect can return while the
             ' connection is still pending, so callers should check Connected.
             connectDone.WaitOne(3000, False) '阻塞或者超时
