@@ -166,6 +166,7 @@ Module Common
             _gen.GenInfo.Sensor1Type = dr.Item("Sensor1Type")
             _gen.GenInfo.Sensor2Type = dr.Item("Sensor2Type")
             ' Init runs only after every GenInfo field is filled.
+            _gen.InitDisplayData()
             _gen.Init()
             GenList.Add(_gen)
         Next

@@ -180,6 +180,7 @@ Partial Class FrmMain
         Me.MinimumSize = New System.Drawing.Size(1024, 700)
         Me.Name = "FrmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.pnlTop.ResumeLayout(False)
         Me.pnlTop.PerformLayout()
         Me.pnlNav.ResumeLayout(False)
