@@ -256,6 +256,7 @@ Module Common
             ' The cancellation runs on its own task. The 20 ms pause only gives it a head start,
             ' and nothing waits for it before Close is called below.
             Thread.Sleep(20)
+            cancleTask.Wait() ' else a late run cancels the tasks made below, and those sets are never polled
             For Each key As String In TaskDic.Keys.ToArray
                 TaskDic(key).Close()
                 TaskDic(key) = Nothing

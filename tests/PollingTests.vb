@@ -5,9 +5,7 @@ Public Class PollingTests
     Private ReadOnly devices As New List(Of ModbusDevice.Device)
 
     Public Sub New()
-        ' Alarm saving needs a database; without tables its inserts just fail (InitDB is not called:
-        ' under the test runner's shadow copy it does not find data/schema.sql).
-        SQLiteHelper.SetDBName(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".db"))
+        UseNewDatabase()   ' decoded alarms are saved to talarm
     End Sub
 
     ' An HGM6510 at unit 1: every register and coil it polls, total kW (register 44) in tenths,
@@ -40,25 +38,26 @@ Public Class PollingTests
 
     <Fact>
     Public Sub TwoTcpSetsArePolledSideBySideAndDecoded()
-        StartDevice("127.0.0.2", 1234)
-        StartDevice("127.0.0.3", 2000)
-        Dim g1 As HGM6510 = NewSet("127.0.0.2")
-        Dim g2 As HGM6510 = NewSet("127.0.0.3")
+        StartDevice("127.0.0.52", 1234)
+        StartDevice("127.0.0.53", 2000)
+        Dim g1 As HGM6510 = NewSet("127.0.0.52")
+        Dim g2 As HGM6510 = NewSet("127.0.0.53")
         GenList.Add(g1)
         GenList.Add(g2)
         StartTask()
-        Assert.True(WaitUntil(Function() g1.kWValue <> 0 AndAlso g2.kWValue <> 0 AndAlso g1.AlarmDic(EnumAlarmType.警告).Contains("燃油液位低警告")))
+        Assert.True(WaitUntil(Function() g1.kWValue <> 0 AndAlso g2.kWValue <> 0 AndAlso g1.AlarmDic(EnumAlarmType.警告).Count = 1))
         Assert.True(g1.ComStatus And g2.ComStatus)
         Assert.Equal(123.4, g1.kWValue, 3)
         Assert.Equal(200.0, g2.kWValue, 3)
         Assert.Equal("1500r/min", g1.DisplayData.转速)
         Assert.Equal(EnumRunStatus.警告报警, g1.DisplayData.RunStatus)
+        Assert.Empty(g1.AlarmDic(EnumAlarmType.停机报警))
     End Sub
 
     <Fact>
     Public Sub TcpSetGoesOfflineWhenTheControllerStopsAndBackWhenItReturns()
-        Dim d As ModbusDevice.Device = StartDevice("127.0.0.4", 1234)
-        Dim g As HGM6510 = NewSet("127.0.0.4")
+        Dim d As ModbusDevice.Device = StartDevice("127.0.0.54", 1234)
+        Dim g As HGM6510 = NewSet("127.0.0.54")
         Dim task As New ComTask(EnumComType.TCPIP)
         task.GensList.Add(g)
         task.StartWork()
@@ -66,7 +65,7 @@ Public Class PollingTests
             Assert.True(WaitUntil(Function() g.ComStatus))
             d.Stop()
             Assert.True(WaitUntil(Function() Not g.ComStatus))
-            StartDevice("127.0.0.4", 1234)
+            StartDevice("127.0.0.54", 1234)
             Assert.True(WaitUntil(Function() g.ComStatus))
         Finally
             task.Close()
