@@ -77,6 +77,7 @@ Public Class HistoryTests
         PollAndWaitSaved(1500, 1)
         PollAndWaitSaved(1600, 2)
         saver.Abort()
+        saver.Join()
         Dim stored As Integer = Count("thisdata")
 
         Using f As New Form
