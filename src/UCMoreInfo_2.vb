@@ -10,6 +10,8 @@ Partial Public Class UCMoreInfo_2
     Public Sub New()
         ' The designer file has no DesignerGenerated attribute, so no constructor calls this for us.
         InitializeComponent()
+        ' The 其他 column takes the width the page gains beyond its design size, so its values show.
+        Panel8.Anchor = Panel8.Anchor Or AnchorStyles.Right
     End Sub
 
     Private Sub Linguister()

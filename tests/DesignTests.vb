@@ -32,10 +32,6 @@ Public Class DesignTests
         Return tmr
     End Function
 
-    Private Shared Sub ClickOn(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>A click on the tile opens its settings; the dialog gets a name and a model.</summary>
     Private Shared Sub EditTile(tile As UCGen, name As String, model As EnumModType)
         Using tmr = AnswerGenSet(Sub(f)

@@ -41,6 +41,11 @@ Public Class HomeTests
             Assert.Equal("500kW", home.lblBuskW.Text)
             Dim alarm As String = p1.AlarmDic(EnumAlarmType.警告)(0)
             Assert.Contains({home.lblAlarm1.Text, home.lblAlarm2.Text}, Function(t) t.Contains("P1 - " & alarm))
+            ' A new alarm set the sound flag; the blinking picture mutes it.
+            SysPara.alarm = EnumYesOrNo.是
+            Assert.True(AlarmPlayFlag)
+            ClickOn(home.PictureBox1)
+            Assert.False(AlarmPlayFlag)
         End Using
     End Sub
 

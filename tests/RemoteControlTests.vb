@@ -19,7 +19,7 @@ Public Class RemoteControlTests
         User.id = 5
         User.role = role
         Try
-            Return AnswerDialogs(answer, Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(btn, {EventArgs.Empty}))
+            Return AnswerDialogs(answer, Sub() ClickOn(btn))
         Finally
             User.loginOK = False
         End Try

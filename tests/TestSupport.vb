@@ -11,6 +11,13 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' Raises the control's Click as a mouse click would, for handlers the screens keep private.
+    ''' </summary>
+    Public Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
     ''' Runs action while every FrmTip or FrmTip1 that opens is closed with result; returns the texts they showed.
     ''' </summary>
     Public Function AnswerDialogs(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
