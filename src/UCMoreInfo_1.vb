@@ -204,11 +204,8 @@ Partial Public Class UCMoreInfo_1
             ShowTexts({lblVolt, lblCur, lblHz, lblOilPress, lblDC, Label29, Label51}, .发电UAB, .IA, .发电频率, .机油压力, .电池电压, .总视在功率, .平均功率因数)
             ShowTexts({Label6, Label8, Label10, Label12, Label14, Label16, Label18}, .转速, .温度, .机油压力, .燃油位, .电池电压, .运行时间, .开机次数)
             Dim busLbls As Label() = {Label26, Label31, Label32, Label24, Label33, Label34, Label22, Label35, Label36, Label20}
-            If GetGenType(LGen.GenInfo.ModType) = EnumGenType.普通机组 Then
-                ShowTexts(busLbls, .市电UAB, .市电UBC, .市电UCA, .市电UA, .市电UB, .市电UC, .市电UA相位, .市电UB相位, .市电UC相位, .市电频率)
-            Else
-                ShowTexts(busLbls, .母排UAB, .母排UBC, .母排UCA, .母排UA, .母排UB, .母排UC, .母排UA相位, .母排UB相位, .母排UC相位, .母排频率)
-            End If
+            ' Sets with mains keep their mains readings in the 母排 fields (as UCHistory reads them); the panel is titled 市电 then.
+            ShowTexts(busLbls, .母排UAB, .母排UBC, .母排UCA, .母排UA, .母排UB, .母排UC, .母排UA相位, .母排UB相位, .母排UC相位, .母排频率)
             ShowTexts({Label50, Label49, Label48, Label46, Label45, Label44, Label42, Label41, Label40, Label38}, .发电UAB, .发电UBC, .发电UCA, .发电UA, .发电UB, .发电UC, .发电UA相位, .发电UB相位, .发电UC相位, .发电频率)
             ShowTexts({Label56, Label57, Label58, Label60, Label61, Label62, Label64, Label65, Label66}, .IA, .IB, .IC, .A相有功功率, .B相有功功率, .C相有功功率, .A相无功功率, .B相无功功率, .C相无功功率)
             ShowTexts({Label68, Label69, Label70, Label72, Label73, Label74, Label78, Label80, Label82}, .A相视在功率, .B相视在功率, .C相视在功率, .A相功率因数, .B相功率因数, .C相功率因数, .累计有功电能, .累计无功电能, .累计视在电能)
