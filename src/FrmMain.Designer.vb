@@ -31,7 +31,6 @@ Partial Class FrmMain
         Me.tsmEditPassword = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmEditUsername = New System.Windows.Forms.ToolStripMenuItem()
         Me.pnlNav = New System.Windows.Forms.Panel()
-        Me.picFold = New System.Windows.Forms.PictureBox()
         Me.btnHome = New GME6.FButton()
         Me.btnComSet = New GME6.FButton()
         Me.btnDesign = New GME6.FButton()
@@ -120,20 +119,9 @@ Partial Class FrmMain
         Me.pnlNav.Controls.Add(Me.btnDesign)
         Me.pnlNav.Controls.Add(Me.btnComSet)
         Me.pnlNav.Controls.Add(Me.btnHome)
-        Me.pnlNav.Controls.Add(Me.picFold)
         Me.pnlNav.Dock = System.Windows.Forms.DockStyle.Left
         Me.pnlNav.Name = "pnlNav"
         Me.pnlNav.Size = New System.Drawing.Size(216, 736)
-        '
-        'picFold
-        '
-        Me.picFold.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.picFold.Image = Global.GME6.My.Resources.Resources.menumovesmall
-        Me.picFold.Location = New System.Drawing.Point(14, 8)
-        Me.picFold.Name = "picFold"
-        Me.picFold.Size = New System.Drawing.Size(18, 18)
-        Me.picFold.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.picFold.TabStop = False
         '
         'btnHome
         '
@@ -199,7 +187,6 @@ Partial Class FrmMain
     Friend WithEvents tsmEditPassword As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmEditUsername As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents pnlNav As System.Windows.Forms.Panel
-    Friend WithEvents picFold As System.Windows.Forms.PictureBox
     Friend WithEvents btnHome As GME6.FButton
     Friend WithEvents btnComSet As GME6.FButton
     Friend WithEvents btnDesign As GME6.FButton

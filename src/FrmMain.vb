@@ -81,10 +81,6 @@ Public Class FrmMain
         pnlNav.Width = btnHome.Width
     End Sub
 
-    Private Sub picFold_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picFold.Click
-        SetNavFold(Not btnHome.FCollapsed)
-    End Sub
-
     Private Sub btnHome_FClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHome.FClick
         If SetBtnSelected(btnHome) Then AddUCtoPanel(New UCHome)
     End Sub

@@ -18,24 +18,16 @@ Module Mod_RegisterKey
     End Function
 
     ''' <summary>
-    ''' mode "E" encrypts text with key into hex digits; any other mode decrypts such hex digits.
-    ''' Each byte is XORed with the key's bytes in turn.
+    ''' mode "E" (the one GetRegKey asks for) encrypts text with key: each byte XORed with the key's
+    ''' bytes in turn, written as hex digits.
     ''' </summary>
     Public Function crypt(ByVal mode As String, ByVal key As String, ByVal text As String) As String
         Dim k() As Byte = System.Text.Encoding.UTF8.GetBytes(key)
-        If mode = "E" Then
-            Dim b() As Byte = System.Text.Encoding.UTF8.GetBytes(text)
-            Dim sb As New System.Text.StringBuilder
-            For i As Integer = 0 To b.Length - 1
-                sb.Append((b(i) Xor k(i Mod k.Length)).ToString("X2"))
-            Next
-            Return sb.ToString
-        Else
-            Dim b(text.Length \ 2 - 1) As Byte
-            For i As Integer = 0 To b.Length - 1
-                b(i) = Convert.ToByte(text.Substring(i * 2, 2), 16) Xor k(i Mod k.Length)
-            Next
-            Return System.Text.Encoding.UTF8.GetString(b)
-        End If
+        Dim b() As Byte = System.Text.Encoding.UTF8.GetBytes(text)
+        Dim sb As New System.Text.StringBuilder
+        For i As Integer = 0 To b.Length - 1
+            sb.Append((b(i) Xor k(i Mod k.Length)).ToString("X2"))
+        Next
+        Return sb.ToString
     End Function
 End Module
