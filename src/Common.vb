@@ -159,8 +159,8 @@ Module Common
             _gen.GenInfo.MainsHandATSStatus = dr.Item("MainsHandATSStatus")
             _gen.GenInfo.BusATSHandStatus = dr.Item("BusATSHandStatus")
             _gen.GenInfo.ATSName = dr.Item("ATSName")
-            _gen.GenInfo.MainsATS1 = IIf(dr.Item("MainsATS1") Is Nothing, "", dr.Item("MainsATS1"))
-            _gen.GenInfo.MainsATS2 = IIf(dr.Item("MainsATS2") Is Nothing, "", dr.Item("MainsATS2"))
+            _gen.GenInfo.MainsATS1 = IIf(IsDBNull(dr.Item("MainsATS1")), "", dr.Item("MainsATS1"))
+            _gen.GenInfo.MainsATS2 = IIf(IsDBNull(dr.Item("MainsATS2")), "", dr.Item("MainsATS2"))
             _gen.GenInfo.Sensor1 = dr.Item("Sensor1")
             _gen.GenInfo.Sensor2 = dr.Item("Sensor2")
             _gen.GenInfo.Sensor1Type = dr.Item("Sensor1Type")
@@ -254,10 +254,9 @@ Module Common
                         End If
                     Next
                 End Sub)
-            ' The cancellation runs on its own task. The 20 ms pause only gives it a head start,
-            ' and nothing waits for it before Close is called below.
-            Thread.Sleep(20)
-            cancleTask.Wait() ' else a late run cancels the tasks made below, and those sets are never polled
+            ' The cancellation runs on its own task, and it has finished before Close is called
+            ' below.
+            cancleTask.Wait()
             For Each key As String In TaskDic.Keys.ToArray
                 TaskDic(key).Close()
                 TaskDic(key) = Nothing
@@ -268,8 +267,9 @@ Module Common
         ' sets that task's port, baud rate and stop bits.
         For Each gn As Gen In GenList.ToArray
             If Not gn.GenInfo.ComType = EnumComType.未使用 Then
-                If TaskDic.ContainsKey(gn.GenInfo.ComPort) Then
-                    TaskDic(gn.GenInfo.ComPort).GensList.Add(gn)
+                Dim taskKey As String = If(gn.GenInfo.ComType = EnumComType.TCPIP, gn.GenInfo.IP, gn.GenInfo.ComPort)
+                If TaskDic.ContainsKey(taskKey) Then
+                    TaskDic(taskKey).GensList.Add(gn)
                 Else
                     comTaskTemp = New ComTask(gn.GenInfo.ComType)
                     comTaskTemp.GensList.Add(gn)
@@ -354,6 +354,7 @@ Module Common
             ' point, so they lie over the grey ring.
             myGraphicsPat.AddArc(Rec, 90, 270)
             picCricleGh.DrawPath(pen, myGraphicsPat)
+            myGraphicsPat.Dispose()
 
             Dim brushPercent As SolidBrush
             If value <> 0 Then '画表达真实的值数据的弧线
@@ -375,6 +376,8 @@ Module Common
                 Dim pen1 As New Pen(myLinearGradientBrush, iLineWidth)
                 picCricleGh.DrawPath(pen1, myGraphicsPath)
                 pen1.Dispose()
+                myLinearGradientBrush.Dispose()
+                myGraphicsPath.Dispose()
             End If
             '书写数值
             If value >= 0 Then
@@ -396,6 +399,7 @@ Module Common
             Dim myGraphicsPat1 As New Drawing2D.GraphicsPath
             myGraphicsPat1.AddArc(Rect1, 90, 270)
             picCricleGh.DrawPath(pen, myGraphicsPat1)
+            myGraphicsPat1.Dispose()
             If value1 <> 0 Then
                 ' The kvar arc is also scaled against RatekW, so kW and kvar arcs of equal length
                 ' mean equal magnitudes.
@@ -414,6 +418,8 @@ Module Common
                 Dim pen2 As New Pen(myLinearGradientBrush1, iLineWidth)
                 picCricleGh.DrawPath(pen2, myGraphicsPath1)
                 pen2.Dispose()
+                myLinearGradientBrush1.Dispose()
+                myGraphicsPath1.Dispose()
             End If
             '书写数值
             Dim brushPercent1 As SolidBrush
@@ -433,7 +439,9 @@ Module Common
                 DirectCast(picCricleGh, IDisposable).Dispose()
             End If
         End Try
+        Dim oldImage As Image = picCricle.Image
         picCricle.Image = picCricle1
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
     ''' <summary>
     ''' 获取机组的类型
