@@ -14,7 +14,7 @@ Public Class FCombobox
         ComboBox1.Font = MyFont.FontCN16
     End Sub
     ''' <summary>
-    ''' Only the FText setter writes this field. A choice made in the drop-down does not change it.
+    ''' The FText setter and a choice made in the drop-down both write this field.
     ''' </summary>
     Private _selectIndex As Integer
     ''' <summary>
@@ -68,6 +68,7 @@ Public Class FCombobox
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        _selectIndex = ComboBox1.SelectedIndex
         Label1.Text = ComboBox1.SelectedItem.ToString
     End Sub
 
