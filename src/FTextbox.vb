@@ -16,8 +16,8 @@ Public Class FTextbox
     <System.ComponentModel.Description("文本")> _
     Public Property FText() As String
         Get
-            ' Returns the last value set here; text typed into TextBox1 is not read back.
-            Return _text
+            ' Returns the current text of TextBox1, including text typed by the user.
+            Return TextBox1.Text
         End Get
         Set(ByVal value As String)
             _text = value
