@@ -376,7 +376,7 @@ Public Class HGM6510
     ''' </summary>
     Public EngState_C() As String = {"发电机组待机", "开机预热延时", "燃油输出延时", "正在起动", "起动间隔延时", "安全运行延时", "开机怠速延时", "开机暖机延时", "发电机组等待带载", "发电机组正在加载", "发电机组正常运行", "发电机组正在卸载", "停机散热延时", "停机怠速延时", "得电停机延时", "等待发电机停稳", "等待发电机静止", "发电机组停机失败"}
     Public EngState_TW() As String = {"發電機組待機", "開機預熱延時", "燃油輸出延時", "正在起動", "起動間隔延時", "安全運行延時", "開機怠速延時", "開機暖機延時", "發電機組等待帶載", "發電機組正在加載", "發電機組正常運行", "發電機組正在卸載", "停機散熱延時", "停機怠速延時", "得電停機延時", "等待發電機停穩", "等待發電機靜止", "發電機組停機失敗"}
-    Public EngState_E() As String = {"At Rest", "PREHEAT TIME", "FUEL ON", "CRANKING", "CRANK REST", "SAFETY ON", "START IDLE", "WARMING UP", "WAIT GENSET LOAD ON", "GENSET LOADING ON", "GENSET NORMAL RUNNING", "GENSET LOADING OFF", "COOLING TIME", "STOP IDLE", "ETS HOLD", "FAIL TO STOP", "WAIT GENS REST", "FAILED TO STOP"}
+    Public EngState_E() As String = {"At Rest", "PREHEAT TIME", "FUEL ON", "CRANKING", "CRANK REST", "SAFETY ON", "START IDLE", "WARMING UP", "WAIT GENSET LOAD ON", "GENSET LOADING ON", "GENSET NORMAL RUNNING", "GENSET LOADING OFF", "COOLING TIME", "STOP IDLE", "ETS HOLD", "WAIT GENS STOP", "WAIT GENS REST", "FAILED TO STOP"}
 
     ''' <summary>
     ''' Builds the two poll requests and the alarm lists. It must run before SetData, SetBitData
