@@ -636,7 +636,7 @@ Public Class HGM8140
     End Sub
 
     Public Overrides Sub SetBitData(_monitorData() As UInt16, ByRef DpyData As _DisplayData, ByRef AlmDic As Collections.Concurrent.ConcurrentDictionary(Of EnumClass.EnumAlarmType, Generic.List(Of String)))
-        DpyData.CommAlarm = BitDataN(_monitorData(0), JianKong17.CAN通信失败警告)  'CAN通信失败警告 
+        DpyData.CommAlarm = BitDataN(_monitorData(JianKong.JianKong17), JianKong17.CAN通信失败警告)  'CAN通信失败警告 
         DpyData.GenCloseStatus = BitDataN(_monitorData(0), JianKong1.发电带负载)
 
         ' Shutdown outranks warning, and warning outranks the running/stopped state. A trip
