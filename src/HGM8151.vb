@@ -733,8 +733,8 @@ Public Class HGM8151
 
         '警告指示
         AlmDic(EnumClass.EnumAlarmType.指示).Clear()
-        ' Indications come from registers 31..33, which are AlarmStr indices 496..543.
-        For i = 31 To 33
+        ' Indications come from registers 31..34, which are AlarmStr indices 496..559.
+        For i = 31 To 34
             For j = 0 To 15
                 If ModToolFun.BitDataN(_monitorData(i), j) Then
                     AlmDic(EnumClass.EnumAlarmType.指示).Add(Common.GetLanStr(i * 16 + j, AlarmStr_C, AlarmStr_TW, AlarmStr_E))
