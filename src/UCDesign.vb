@@ -205,7 +205,7 @@ Public Class UCDesign
             ' updates the row matched by Id.
             If uc.EditGenInfo.Index = -1 Then
                 s.Append("insert into tgensets ('index','Modtype','Name','DisplayWidth','RateKw','ComType','ComPort','ModAddr','Band','BitStop','IP','MainsHandATSFlag','BusATSHandFlag','ATSName','MainsATS1','MainsATS2','Sensor1','Sensor2','Sensor1Type','Sensor2Type') values (")
-                s.Append(i & "," & CInt(uc.EditGenInfo.ModType) & ",'" & SqlText(uc.EditGenInfo.Name) & "',")
+                s.Append(CStr(i + 1) & "," & CInt(uc.EditGenInfo.ModType) & ",'" & SqlText(uc.EditGenInfo.Name) & "',")
                 s.Append(uc.EditGenInfo.DisplayWidth & "," & uc.EditGenInfo.RatekW & ",")
                 s.Append(CInt(uc.EditGenInfo.ComType) & ",'")
                 s.Append(SqlText(uc.EditGenInfo.ComPort) & "'," & CStr(uc.EditGenInfo.ModAddr) & ",")

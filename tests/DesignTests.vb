@@ -64,6 +64,11 @@ Public Class DesignTests
             Assert.IsType(Of HGM6510)(GenList(1))
             Assert.Equal("Set B", GenList(1).GenInfo.Name)
             Assert.Same(GenList(1), tiles(1).Gen)
+
+            ucd.btnAdd.PerformClick()
+            Assert.Equal(1, ucd.PDAndSaveUCGen())
+            Dim indexes = SQLiteHelper.ExecuteQuery("select ""index"" from tgensets order by id").Rows.Cast(Of Data.DataRow).Select(Function(r) CLng(r(0)))
+            Assert.Equal({1L, 2L, 3L}, indexes)
         End Using
     End Sub
 
