@@ -36,6 +36,9 @@ Partial Public Class UCHistory
         If tb Is Nothing Then Exit Sub
         If tb.Rows.Count = 0 Then
             lblTip.Text = ModToolFun.GetLangStr(ModPara.LangStr.无记录)
+            listTmpData.Clear()
+            listDataX.Clear()
+            ListAlarmStr.Clear()
             HScrollBar1.Visible = False
         Else
             lblTip.Text = ModToolFun.GetLangStr(ModPara.LangStr.共查到) & tb.Rows.Count & ModToolFun.GetLangStr(ModPara.LangStr.条)
@@ -499,12 +502,12 @@ Partial Public Class UCHistory
     End Sub
 
     Private Sub AxTChart1_OnMouseDown(sender As Object, e As AxTeeChart.ITChartEvents_OnMouseDownEvent)
-        ' CalcPosPoint turns the mouse pixel into a bottom-axis value. Positions 1 through the
-        ' record count load record pos - 1; other positions are ignored.
+        ' CalcPosPoint turns the mouse pixel into a bottom-axis value. Positions 0 through the
+        ' record count minus one load record pos; other positions are ignored.
         Dim pos As Integer = AxTChart1.Axis.Bottom.CalcPosPoint(e.x)
         If listTmpData.Count > 0 Then
-            If pos > 0 And pos <= listTmpData.Count Then
-                LoadValue(pos - 1)
+            If pos >= 0 And pos < listTmpData.Count Then
+                LoadValue(pos)
             End If
         End If
     End Sub

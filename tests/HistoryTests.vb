@@ -93,17 +93,19 @@ Public Class HistoryTests
             uc.btnSearch.PerformClick()
             Assert.Equal(GetLangStr(ModPara.LangStr.共查到) & stored & GetLangStr(ModPara.LangStr.条), uc.lblTip.Text)
             Assert.Equal(stored, uc.AxTChart1.Series(0).Count)
-            ClickChart(uc, 1)
+            ClickChart(uc, 0)
             Assert.Equal("1500r/min", uc.Label34.Text)
             Assert.Equal("400V", uc.Label7.Text)
             Assert.Contains(uc.flpAlarm.Controls.Cast(Of FAlarmLbl), Function(l) l.lbl.Text = "     " & alarm.Rows(0)("alarmName"))
-            ClickChart(uc, stored)
+            ClickChart(uc, stored - 1)
             Assert.Equal("1600r/min", uc.Label34.Text)
 
             uc.DateTimePicker3.Value = begin.AddSeconds(-2)
             uc.btnSearch.PerformClick()
             Assert.Equal(GetLangStr(ModPara.LangStr.无记录), uc.lblTip.Text)
             Assert.Equal(0, uc.AxTChart1.Series(0).Count)
+            uc.chk_1.Checked = Not uc.chk_1.Checked
+            Assert.Equal(0, uc.AxTChart1.Series(1).Count)
         End Using
     End Sub
 End Class
