@@ -30,8 +30,6 @@ Partial Public Class UCHistory
     Private Sub LoadValue(ByVal index As Integer)
         Label99.Text = listDataX(index)
 
-        Dim genItem As Gen = GenList(cbogen.SelectedIndex)
-
         ' Columns 0 to 44 follow the fixed order also used by the CSV header and the curve combo
         ' lists, and the units added here assume that order.
         Label7.Text = listTmpData(index)(0) & "V"
@@ -219,8 +217,12 @@ Partial Public Class UCHistory
                         Dim TmpStr As String = ""
                         TmpStr = GetLangStr(LangStr.时间)
                         Dim genType As EnumClass.EnumGenType
-                        Dim genItem As Gen = GenList(cbogen.SelectedIndex)
-                        genType = GetGenType(genItem.GenInfo.ModType)
+                        If cbogen.Items.Count = 0 Then
+                            genType = EnumClass.EnumGenType.并机机组
+                        Else
+                            Dim genItem As Gen = GenList(cbogen.SelectedIndex)
+                            genType = GetGenType(genItem.GenInfo.ModType)
+                        End If
                         ' 0 To 44 must match the 45 value columns written per row below.
                         For i As Integer = 0 To 44
                             Select Case genType
@@ -238,7 +240,7 @@ Partial Public Class UCHistory
                             For rowNum = 0 To listTmpData.Count - 1
                                 TmpStr = listDataX(rowNum)
                                 For colNum = 0 To 44
-                                    TmpStr = TmpStr & "," & listTmpData(rowNum)(colNum)
+                                    TmpStr = TmpStr & "," & listTmpData(rowNum)(colNum).ToString(System.Globalization.CultureInfo.InvariantCulture)
                                 Next
                                 TmpStr = TmpStr & "," & ListAlarmStr(rowNum)
                                 sr.WriteLine(TmpStr)
