@@ -17,11 +17,14 @@ Public Class UC_Mylabel
 	End Sub
 	
 	Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+		If Width <= 0 OrElse Height <= 0 Then Return
 		Dim bmp As New Bitmap(Width, Height)
 		Dim grphx As Graphics = Graphics.FromImage(bmp)
 		grphx.SmoothingMode = SmoothingMode.HighQuality
 		grphx.Clear(Color.FromArgb(100, 100, 100))
-		grphx.DrawRectangle(New Pen(Color.FromArgb(100, 100, 100)), New Rectangle(0, 0, Width - 1, Height - 1))
+		Using borderPen As New Pen(Color.FromArgb(100, 100, 100))
+			grphx.DrawRectangle(borderPen, New Rectangle(0, 0, Width - 1, Height - 1))
+		End Using
 		If _selected Then
 			Dim rct As New Rectangle(0, 0, Width - 1, Height)
 			Dim cb As New ColorBlend()
@@ -30,22 +33,31 @@ Public Class UC_Mylabel
 			Dim lgBrush As New LinearGradientBrush(rct, Color.Black, Color.Black, 90F)
 			lgBrush.InterpolationColors = cb
 			grphx.FillRectangle(lgBrush, rct)
-			grphx.DrawRectangle(New Pen(Color.FromArgb(170, 187, 204)), rct)
+			lgBrush.Dispose()
+			Using selPen As New Pen(Color.FromArgb(170, 187, 204))
+				grphx.DrawRectangle(selPen, rct)
+			End Using
 			grphx.SmoothingMode = SmoothingMode.AntiAlias
-			grphx.DrawLine(New Pen(Color.Maroon, 2), 0, Height - 1, Width, Height - 1)
+			Using linePen As New Pen(Color.Maroon, 2)
+				grphx.DrawLine(linePen, 0, Height - 1, Width, Height - 1)
+			End Using
 			' Pointer base sits at Height+1, just below the bitmap, so only a triangle rising 8 px
 			' from the bottom edge shows. Width 100 gives points (42,H+1), (50,H-8), (58,H+1).
 			Dim p() As Point = {New Point(CInt(Width / 2.0 - 8), Height + 1), New Point(CInt(Width / 2.0), Height - 8), New Point(CInt(Width / 2.0 + 8), Height + 1)}
 			grphx.FillPolygon(Brushes.White, p)
-			grphx.DrawPolygon(New Pen(Color.Maroon, 2), p)
+			Using polyPen As New Pen(Color.Maroon, 2)
+				grphx.DrawPolygon(polyPen, p)
+			End Using
 		End If
 		Dim sf As StringFormat = StringFormat.GenericDefault
 		sf.Alignment = StringAlignment.Center
 		sf.LineAlignment = StringAlignment.Center
 		' Text is centered but shifted 3 px down.
 		Dim rct2 As New Rectangle(ClientRectangle.X, ClientRectangle.Y + 3, ClientRectangle.Width, ClientRectangle.Height)
-		grphx.DrawString(Text, Font, New SolidBrush(ForeColor), rct2, sf)
-		e.Graphics.DrawImage(bmp.Clone(), 0, 0)
+		Using textBrush As New SolidBrush(ForeColor)
+			grphx.DrawString(Text, Font, textBrush, rct2, sf)
+		End Using
+		e.Graphics.DrawImage(bmp, 0, 0)
 		grphx.Dispose()
 		bmp.Dispose()
 	End Sub
@@ -57,7 +69,9 @@ Public Class UC_Mylabel
 		Set(value As Boolean)
 			_selected = value
 			' Repaints immediately on change rather than waiting for a paint message.
-			OnPaint(New PaintEventArgs(CreateGraphics(), New Rectangle(0, 0, Width, Height)))
+			Using g As Graphics = CreateGraphics()
+				OnPaint(New PaintEventArgs(g, New Rectangle(0, 0, Width, Height)))
+			End Using
 		End Set
 	End Property
 End Class
