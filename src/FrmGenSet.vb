@@ -66,23 +66,19 @@ Public Class FrmGenSet
         End With
     End Sub
 
-    ''' <summary>
-    ''' FTextbox.FText and FCombobox.FText return only what was set in code, so the typed text and
-    ''' the chosen index are read from their inner controls.
-    ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         With EditUCGen.EditGenInfo
-            .Name = txtName.TextBox1.Text
-            .ModType = CType(cboModType.ComboBox1.SelectedIndex, EnumModType)
-            .DisplayWidth = CInt(Val(txtWidth.TextBox1.Text))
-            .RatekW = Val(txtRatekW.TextBox1.Text)
-            .MainsHandATSFlag = cboMainsATSFlag.ComboBox1.SelectedIndex
-            .BusATSHandFlag = cboBusATSFlag.ComboBox1.SelectedIndex
-            .ATSName = txtATSName.TextBox1.Text
-            .MainsATS1 = txtMainsATS1.TextBox1.Text
-            .MainsATS2 = txtMainsATS2.TextBox1.Text
-            .Sensor1 = txtSensor1.TextBox1.Text
-            .Sensor2 = txtSensor2.TextBox1.Text
+            .Name = txtName.FText
+            .ModType = CType(cboModType.FText, EnumModType)
+            .DisplayWidth = CInt(Val(txtWidth.FText))
+            .RatekW = Val(txtRatekW.FText)
+            .MainsHandATSFlag = cboMainsATSFlag.FText
+            .BusATSHandFlag = cboBusATSFlag.FText
+            .ATSName = txtATSName.FText
+            .MainsATS1 = txtMainsATS1.FText
+            .MainsATS2 = txtMainsATS2.FText
+            .Sensor1 = txtSensor1.FText
+            .Sensor2 = txtSensor2.FText
             .Sensor1Type = cboSensor1Type.ComboBox1.Text
             .Sensor2Type = cboSensor2Type.ComboBox1.Text
         End With
