@@ -436,7 +436,7 @@ Module Common
             pen.Dispose()
         Finally
             If Not (picCricleGh Is Nothing) Then
-                DirectCast(picCricleGh, IDisposable).Dispose()
+                picCricleGh.Dispose()
             End If
         End Try
         Dim oldImage As Image = picCricle.Image
