@@ -218,8 +218,7 @@ Public Class ModbusTCP
                 ' Discards bytes already waiting so a late reply to an earlier request is not read
                 ' as this one's.
                 While tcpAsyCl.Available() <> 0
-                    Dim num1 As Integer = tcpAsyCl.Available()
-                    Dim bytes(num1 - 1) As Byte
+                    Dim bytes(tcpAsyCl.Available() - 1) As Byte
                     tcpAsyCl.Receive(bytes)
                 End While
                 tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, AddressOf OnSend, Nothing)
@@ -308,8 +307,7 @@ Public Class ModbusTCP
             write_data = CreateReadHeader(FunNum, startAddress, length, FunNum, dataBuf)
             Try
                 While tcpAsyCl.Available() <> 0
-                    Dim num1 As Integer = tcpAsyCl.Available()
-                    Dim bytes(num1 - 1) As Byte
+                    Dim bytes(tcpAsyCl.Available() - 1) As Byte
                     tcpAsyCl.Receive(bytes)
                 End While
                 tcpAsyCl.Send(write_data, write_data.Length, SocketFlags.None)
