@@ -12,11 +12,11 @@ Public Class SQLiteHelper
     ''' durability on power loss for write speed.
     ''' </summary>
     Private Shared connectString As String = "Data Source=" + dbName + ";Pooling=true;FailIfMissing=false;Synchronous=Off;Journal Mode=WAL;"
-    Private Shared obj1 As New Object
+    Private Shared connectionLock As New Object
     Private Shared obj2 As New Object
     ''' <summary>
-    ''' One shared connection, opened on first use and left open; all access goes through the obj1
-    ''' lock.
+    ''' One shared connection, opened on first use and left open; all access goes through
+    ''' connectionLock.
     ''' </summary>
     Private Shared CN As New SQLiteConnection(connectString)
 
@@ -66,7 +66,7 @@ Public Class SQLiteHelper
 
     Public Shared Function ExecuteNonQuery(sql As String, Optional dataBytes1 As Byte() = Nothing, Optional dataBytes2 As Byte() = Nothing) As Integer
         Dim result As Integer = 0
-        SyncLock obj1
+        SyncLock connectionLock
             If CN.State = ConnectionState.Open Then
             Else
                 CN.Open()
@@ -97,7 +97,7 @@ Public Class SQLiteHelper
         End SyncLock
     End Function
     Public Shared Function ExecuteQuery(sql As String) As DataTable
-        SyncLock obj1
+        SyncLock connectionLock
             If CN.State = ConnectionState.Open Then
             Else
                 CN.Open()
@@ -124,7 +124,7 @@ Public Class SQLiteHelper
     ''' Runs sql with its ? placeholders bound to values in order; returns the rows changed, or -1 on an SQL error.
     ''' </summary>
     Public Shared Function ExecuteParams(sql As String, ParamArray values() As Object) As Integer
-        SyncLock obj1
+        SyncLock connectionLock
             If CN.State <> ConnectionState.Open Then CN.Open()
             Using cmd As SQLiteCommand = CN.CreateCommand()
                 cmd.CommandText = sql
@@ -143,7 +143,7 @@ Public Class SQLiteHelper
     ''' Queries sql with its ? placeholders bound to values in order.
     ''' </summary>
     Public Shared Function QueryParams(sql As String, ParamArray values() As Object) As DataTable
-        SyncLock obj1
+        SyncLock connectionLock
             If CN.State <> ConnectionState.Open Then CN.Open()
             Using cmd As SQLiteCommand = CN.CreateCommand()
                 cmd.CommandText = sql

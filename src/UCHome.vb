@@ -1,6 +1,6 @@
 Public Class UCHome
 
-    Private flag1 As Boolean
+    Private alarm2Leads As Boolean
     Private ReadOnly moveHeight As Integer = 35
     Private index As Integer = 0
     Private count As Integer
@@ -96,10 +96,10 @@ Public Class UCHome
                 PictureBox1.Visible = True
             End If
 
-            ' Both labels move up 4 px per tick. flag1 records which label leads, so the trailing
-            ' one stays 35 px behind.
+            ' Both labels move up 4 px per tick. alarm2Leads records which label leads, so the
+            ' trailing one stays 35 px behind.
             lblAlarm1.Top = lblAlarm1.Top - 4
-            If flag1 Then
+            If alarm2Leads Then
                 lblAlarm2.Top = lblAlarm1.Top - moveHeight
             Else
                 lblAlarm2.Top = lblAlarm1.Top + moveHeight
@@ -114,7 +114,7 @@ Public Class UCHome
                 lblAlarm1.Tag = AlarmList(index).gn
                 index += 1
                 lblAlarm1.Top = lblAlarm2.Top + moveHeight
-                flag1 = True
+                alarm2Leads = True
             End If
             If lblAlarm2.Top < -lblAlarm2.Height Then
                 If index >= AlarmList.Count Then
@@ -123,7 +123,7 @@ Public Class UCHome
                 lblAlarm2.Text = AlarmList(index).alarmStr
                 lblAlarm2.Tag = AlarmList(index).gn
                 index += 1
-                flag1 = False
+                alarm2Leads = False
             End If
 
             count += 1
