@@ -637,13 +637,13 @@ Public Class HGM8140
 
     Public Overrides Sub SetBitData(_monitorData() As UInt16, ByRef DpyData As _DisplayData, ByRef AlmDic As Collections.Concurrent.ConcurrentDictionary(Of EnumClass.EnumAlarmType, Generic.List(Of String)))
         DpyData.CommAlarm = BitDataN(_monitorData(JianKong.JianKong17), JianKong17.CAN通信失败警告)  'CAN通信失败警告 
-        DpyData.GenCloseStatus = BitDataN(_monitorData(0), JianKong1.发电带负载)
+        DpyData.GenCloseStatus = BitDataN(_monitorData(JianKong.JianKong1), JianKong1.发电带负载)
 
         ' Shutdown outranks warning, and warning outranks the running/stopped state. A trip
         ' without shutdown counts as a warning.
-        If BitDataN(_monitorData(0), JianKong1.公共停机报警) Or BitDataN(_monitorData(0), JianKong1.公共跳闸停机) Then
+        If BitDataN(_monitorData(JianKong.JianKong1), JianKong1.公共停机报警) Or BitDataN(_monitorData(JianKong.JianKong1), JianKong1.公共跳闸停机) Then
             DpyData.RunStatus = EnumClass.EnumRunStatus.停机报警
-        ElseIf (BitDataN(_monitorData(0), JianKong1.公共警告报警) Or BitDataN(_monitorData(0), JianKong1.公共跳闸不停机)) Then
+        ElseIf (BitDataN(_monitorData(JianKong.JianKong1), JianKong1.公共警告报警) Or BitDataN(_monitorData(JianKong.JianKong1), JianKong1.公共跳闸不停机)) Then
             DpyData.RunStatus = EnumClass.EnumRunStatus.警告报警
         Else
             ' GenStatus is set in SetDisplayData from the measurement read, so this state can lag
@@ -657,11 +657,11 @@ Public Class HGM8140
 
         ' Byte 5 is JianKong6. Auto is tested first, so if several mode bits are set auto wins.
         ' With none of bits 1..3 set, SystemMode is empty.
-        If BitDataN(_monitorData(5), 1) Then
+        If BitDataN(_monitorData(JianKong.JianKong6), JianKong6.系统在自动模式) Then
             DpyData.SystemMode = GetLanStr(0, SytemMode_C, SytemMode_TW, SytemMode_E) '"自动模式" '自动模式
-        ElseIf BitDataN(_monitorData(5), 2) Then
+        ElseIf BitDataN(_monitorData(JianKong.JianKong6), JianKong6.系统在手动模式) Then
             DpyData.SystemMode = GetLanStr(1, SytemMode_C, SytemMode_TW, SytemMode_E) '"手动模式" '手动模式
-        ElseIf BitDataN(_monitorData(5), 3) Then
+        ElseIf BitDataN(_monitorData(JianKong.JianKong6), JianKong6.系统在停机模式) Then
             DpyData.SystemMode = GetLanStr(2, SytemMode_C, SytemMode_TW, SytemMode_E) '"停机模式"
         Else
             DpyData.SystemMode = ""
@@ -673,9 +673,9 @@ Public Class HGM8140
             DpyData.GenNormal = False
         End If
         '报警指示灯
-        DpyData.LedStop = BitDataN(_monitorData(5), 3)
-        DpyData.LedAuto = BitDataN(_monitorData(5), 1)
-        DpyData.LedManual = BitDataN(_monitorData(5), 2)
+        DpyData.LedStop = BitDataN(_monitorData(JianKong.JianKong6), JianKong6.系统在停机模式)
+        DpyData.LedAuto = BitDataN(_monitorData(JianKong.JianKong6), JianKong6.系统在自动模式)
+        DpyData.LedManual = BitDataN(_monitorData(JianKong.JianKong6), JianKong6.系统在手动模式)
         DpyData.LedAlarmMute = False
 
         '停机报警
