@@ -1,8 +1,6 @@
 Imports GME6.ModDefine
 
 Public Class FTextbox
-    Private _text As String
-
     Public Sub New()
 
         ' 此调用是设计器所必需的。
@@ -20,8 +18,7 @@ Public Class FTextbox
             Return TextBox1.Text
         End Get
         Set(ByVal value As String)
-            _text = value
-            TextBox1.Text = _text
+            TextBox1.Text = value
         End Set
     End Property
 End Class
