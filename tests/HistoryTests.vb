@@ -28,11 +28,12 @@ Public Class HistoryTests
     End Function
 
     ' One poll of the registers, then waits until the program's own saving loop has stored it.
-    Private Sub PollAndWaitSaved(ByVal speed As UShort, ByVal n As Integer)
+    Private Sub PollAndWaitSaved(ByVal speed As UShort)
         regs(66) = speed
         gen.SetData(2, regs)
+        Dim saved As Integer = Count("thisdata")
         Dim t As Date = Now.AddSeconds(10)
-        Do While Count("thisdata") < n And Now < t
+        Do While Count("thisdata") = saved And Now < t
             Threading.Thread.Sleep(50)
         Loop
     End Sub
@@ -74,10 +75,13 @@ Public Class HistoryTests
         Dim begin As Date = Now
         Dim saver As New Threading.Thread(AddressOf Common.SaveHistoryData) With {.IsBackground = True}
         saver.Start()
-        PollAndWaitSaved(1500, 1)
-        PollAndWaitSaved(1600, 2)
+        PollAndWaitSaved(1500)
+        PollAndWaitSaved(1600)
         saver.Abort()
         saver.Join()
+        ' FrmMain's saving loop, left running by a start test, stores only sets that are online.
+        gen.ComStatus = False
+        Threading.Thread.Sleep(100)
         Dim stored As Integer = Count("thisdata")
 
         Using f As New Form
