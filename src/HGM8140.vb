@@ -597,7 +597,7 @@ Public Class HGM8140
                 buf = CType(Fun05.发电, UInt16)
                 CmdWriteDataDic.Add(10, New _CmdData(CByte(GenInfo.ModAddr), 5, buf, &HFF00))
             Case EnumClass.EnumWriteCMD.分闸
-                buf = CType(Fun05.发电, UInt16)
+                buf = CType(Fun05.市电, UInt16)
                 CmdWriteDataDic.Add(10, New _CmdData(CByte(GenInfo.ModAddr), 5, buf, &HFF00))
         End Select
 

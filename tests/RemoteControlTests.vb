@@ -69,6 +69,12 @@ Public Class RemoteControlTests
             AssertCoil(gn, HGM6100NC_CAN.Fun05.发电)
         End Using
         Assert.Equal({GetLangStr(LangStr.市电合分闸键), GetLangStr(LangStr.发电合分闸键)}, LoggedItems(8))
+        Dim g8140 As Gen = NewSet(New HGM8140, EnumModType.HGM8140, 11)
+        Using page As New UCMoreInfo_1
+            page.LGen = g8140
+            Click(page.btnOpen_2)
+            AssertCoil(g8140, HGM8140.Fun05.市电)
+        End Using
     End Sub
 
     <Fact>
