@@ -45,7 +45,7 @@ Public Class PollingTests
         GenList.Add(g1)
         GenList.Add(g2)
         StartTask()
-        Assert.True(WaitUntil(Function() g1.kWValue <> 0 AndAlso g2.kWValue <> 0 AndAlso g1.AlarmDic(EnumAlarmType.警告).Count = 1))
+        Assert.True(WaitUntil(Function() g1.kWValue <> 0 AndAlso g2.kWValue <> 0 AndAlso g1.AlarmDic(EnumAlarmType.警告).Count = 1 AndAlso g1.DisplayData.转速 IsNot Nothing))
         Assert.True(g1.ComStatus And g2.ComStatus)
         Assert.Equal(123.4, g1.kWValue, 3)
         Assert.Equal(200.0, g2.kWValue, 3)
