@@ -197,6 +197,8 @@ Public Class ComTask
     ''' 打开通信端口
     ''' </summary>
     Public Sub OpenCom()
+        ' After Close the port stays closed, even when a failed exchange asks for it again.
+        If source.IsCancellationRequested Then Return
         Try
             ' A port that is not present sets COMOK false, so COMWork keeps retrying.
             If SerialPort.GetPortNames.Contains(ComPort) Then
@@ -224,7 +226,8 @@ Public Class ComTask
     ''' </summary>
     Public Sub OpenTCPIP()
         ' Port 502 is the standard Modbus TCP port. Any previous client is disconnected first, so
-        ' only one connection is held.
+        ' only one connection is held. After Close no connection is made again.
+        If source.IsCancellationRequested Then Return
         Dim mGen As Gen = GensList(0)
         If TCPClient IsNot Nothing Then
             TCPClient.DisConnect()

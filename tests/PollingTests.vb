@@ -70,6 +70,23 @@ Public Class PollingTests
         Finally
             task.Close()
         End Try
+        ' Closed while waiting on a controller that never answers, the task connects no more.
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Parse("127.0.0.55"), 502)
+        silent.Start()
+        task = New ComTask(EnumComType.TCPIP)
+        task.GensList.Add(NewSet("127.0.0.55"))
+        task.StartWork()
+        Try
+            Assert.True(WaitUntil(Function() silent.Pending))
+            Using first As Net.Sockets.TcpClient = silent.AcceptTcpClient()
+                Threading.Thread.Sleep(300)
+                task.Close()
+                Threading.Thread.Sleep(3500)
+                Assert.False(silent.Pending)
+            End Using
+        Finally
+            silent.Stop()
+        End Try
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
