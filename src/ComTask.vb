@@ -305,9 +305,10 @@ Public Class ComTask
                     Time2 = Date.Now                                '接收完毕的当前时间
                 Loop While Time2.Ticks - Time1.Ticks < 20000000 '超过2s没有收到数据则判定超时
                 If COM.BytesToRead = ByteNum Then COM.Read(DataBuf, 0, ByteNum) Else Return Nothing     '读取全部接收到的数据
-                ' Replies to 9 and 10 are neither CRC-checked nor unpacked, so the result stays
-                ' Nothing for them.
+                ' Replies to 9 and 10 are neither CRC-checked nor unpacked: an empty result marks
+                ' the write as done.
                 If cmd.FunNum = 9 Or cmd.FunNum = 10 Then
+                    RWData_COM = New UShort() {}
                 Else
                     ' Bytes are packed in pairs. Example: 3 data bytes are read as 4, giving 2
                     ' words.
@@ -408,6 +409,7 @@ Public Class ComTask
                 End If
 
                 If cmd.FunNum = 9 Or cmd.FunNum = 10 Then
+                    RWData_TCPIP = New UShort() {}   ' the write is done; there are no words to unpack
                 Else
                     If DataByteNum Mod 2 = 1 Then DataByteNum += 1 : ReDim Preserve DataBuf(DataByteNum - 1) ' odd byte count (01 replies): pad to a whole word, as RWData_COM does
                     '把数据向上取整
