@@ -171,6 +171,11 @@ Public Class ModbusTCP
     Public Function ReadSyncData(ByRef inData() As Byte) As Boolean
         ' write_data is read outside the Try, so calling this before any write throws.
         Select Case write_data(7)
+            Case 1
+                ' One byte per 8 coils: 20 coils give 3 data bytes and a 12-byte reply.
+                DataByteLen = (write_data(11) + 7) \ 8
+                ReadByteLen = DataByteLen + 9
+                StartByte = 9
             Case 3
                 ' Example: a read of 10 registers expects 29 bytes, with data at offset 9. Only
                 ' the low byte of the count, byte 11, is used.
@@ -194,7 +199,8 @@ Public Class ModbusTCP
         If tcpAsyCl IsNot Nothing AndAlso tcpAsyCl.Connected Then
             Try
                 ReDim tcpSyncClBuffer(ReadByteLen - 1)
-                tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None)
+                ' The reply must arrive whole in this single Receive, or the call fails.
+                If tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None) <> ReadByteLen Then Return False
                 ReDim inData(DataByteLen - 1)
                 Array.Copy(tcpSyncClBuffer, StartByte, inData, 0, inData.Length)
                 Return True
@@ -224,6 +230,10 @@ Public Class ModbusTCP
                 tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, AddressOf OnSend, Nothing)
 
                 Select Case write_data(7)
+                    Case 1
+                        DataByteLen = (write_data(11) + 7) \ 8
+                        ReadByteLen = DataByteLen + 9
+                        StartByte = 9
                     Case 3, 4
                         ReadByteLen = write_data(11) * 2 + 9
                         StartByte = 9
@@ -281,8 +291,14 @@ Public Class ModbusTCP
             Exit Sub
         End If
 
-        Dim num As Integer = tryGet.EndReceive(result)
-        If num > 0 Then
+        Dim num As Integer
+        Try
+            num = tryGet.EndReceive(result)
+        Catch ex As Exception
+            num = 0   ' a reset or closed connection fails the read instead of ending the process
+        End Try
+        ' The reply must arrive whole in this single receive, as in SyncReadWriteData.
+        If num = ReadByteLen Then
 
             ' The transaction id must match, which rejects replies meant for other requests.
             If write_data(0) <> tcpSyncClBuffer(0) Or write_data(1) <> tcpSyncClBuffer(1) Then
